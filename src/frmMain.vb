@@ -1,0 +1,73 @@
+''' <summary>
+''' Main window: an MDI container whose menu opens each screen as a child.
+''' </summary>
+Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+        Dim mnuMain As New MainMenu
+        Dim mnuKana As MenuItem = mnuMain.MenuItems.Add("&Kana")
+        Dim mnuKanji As MenuItem = mnuMain.MenuItems.Add("K&anji")
+        Dim mnuWords As MenuItem = mnuMain.MenuItems.Add("&Words")
+        Dim mnuHelp As MenuItem = mnuMain.MenuItems.Add("&Help")
+
+        AddChild(mnuKana, "Kana Choice: Hiragana", Function() New frmKanaChoice With {.blnHiragana = True})
+        AddChild(mnuKana, "Kana Choice: Katakana", Function() New frmKanaChoice)
+        AddChild(mnuKana, "Kana Choice: Hiragana (reversed)", Function() New frmKanaChoice With {.blnHiragana = True, .blnReverse = True})
+        AddChild(mnuKana, "Kana Choice: Katakana (reversed)", Function() New frmKanaChoice With {.blnReverse = True})
+        mnuKana.MenuItems.Add("-")
+        AddChild(mnuKana, "Kana Match: Hiragana - Meaning", Function() New frmKanaMatch With {.blnHiragana = True})
+        AddChild(mnuKana, "Kana Match: Katakana - Meaning", Function() New frmKanaMatch With {.blnKatakana = True})
+        AddChild(mnuKana, "Kana Match: Hiragana - Katakana", Function() New frmKanaMatch With {.blnHiragana = True, .blnKatakana = True})
+        mnuKana.MenuItems.Add("-")
+        AddChild(mnuKana, "Kana Reading: Hiragana", Function() New frmKanaRead With {.blnHiragana = True})
+        AddChild(mnuKana, "Kana Reading: Katakana", Function() New frmKanaRead With {.blnKatakana = True})
+        AddChild(mnuKana, "Kana Reading: Both", Function() New frmKanaRead With {.blnHiragana = True, .blnKatakana = True})
+        mnuKana.MenuItems.Add("-")
+        AddChild(mnuKana, "Kana Practice Sheets: Hiragana", Function() New frmKanaPrint With {.blnHiragana = True})
+        AddChild(mnuKana, "Kana Practice Sheets: Katakana", Function() New frmKanaPrint)
+
+        AddChild(mnuKanji, "Kanji Reading", Function() New frmKanjiRead)
+        mnuKanji.MenuItems.Add("-")
+        AddChild(mnuKanji, "Kanji Reverse: by Meaning", Function() New frmKanjiReverse)
+        AddChild(mnuKanji, "Kanji Reverse: by On", Function() New frmKanjiReverse With {.blnOn = True})
+        AddChild(mnuKanji, "Kanji Reverse: by Kun", Function() New frmKanjiReverse With {.blnKun = True})
+        AddChild(mnuKanji, "Kanji Reverse: by Nanori", Function() New frmKanjiReverse With {.blnNanori = True})
+        mnuKanji.MenuItems.Add("-")
+        AddChild(mnuKanji, "Kanji Stroke Order", Function() New frmKanjiStrokeOrder)
+        AddChild(mnuKanji, "Sentences", Function() New frmSentences)
+        mnuKanji.MenuItems.Add("-")
+        AddChild(mnuKanji, "Kanji pronunciation tool", Function() New KanjiPronunciation)
+
+        AddChild(mnuWords, "Dictionary Lookup", Function() New frmLookup)
+        AddChild(mnuWords, "Dictionary Lookup / List Creation", Function() New frmLookup2)
+        AddChild(mnuWords, "Vocabulary List Edit", Function() New frmVocabularyListsEdit)
+        mnuWords.MenuItems.Add("-")
+        AddChild(mnuWords, "Verb conjugation: Ichidan", Function() New frmIchidanVerbsSimple)
+        AddChild(mnuWords, "Verb conjugation: Shimo", Function() New frmIchidanVerbsSimple With {.blnShimo = True})
+        AddChild(mnuWords, "Verb conjugation: Suru", Function() New frmIchidanVerbsSimple With {.blnSuru = True})
+        AddChild(mnuWords, "Verb conjugation: Kuru", Function() New frmIchidanVerbsSimple With {.blnKuru = True})
+        AddChild(mnuWords, "Adjective conjugation", Function() New frmAdjectivesSimple)
+
+        AddChild(mnuHelp, "Version Check", Function() New frmVersionCheck)
+
+        Me.Menu = mnuMain
+        Me.IsMdiContainer = True
+        Me.Text = "TORBERO"
+        Me.ClientSize = New System.Drawing.Size(1000, 720)
+    End Sub
+
+    Private Sub AddChild(ByVal mnuParent As MenuItem, ByVal strText As String, ByVal NewForm As Func(Of Form))
+        mnuParent.MenuItems.Add(strText, Sub(sender As Object, e As EventArgs) ShowChild(NewForm()))
+    End Sub
+
+    Private Sub ShowChild(ByVal frm As Form)
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        strVersion = My.Application.Info.Version.ToString
+    End Sub
+End Class
