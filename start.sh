@@ -3,6 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src -nologo -v q
+bash stubs/printer.sh
 if [ -z "$DISPLAY" ]; then
     Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     export DISPLAY=:99

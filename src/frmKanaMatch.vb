@@ -54,7 +54,7 @@ Public Class frmKanaMatch
             End If
             ' Ordering by Group puts the lower groups first, so small intCap values draw only from
             ' them.
-            strQuery += " And [Group] < 6 Order By Group, Meaning"
+            strQuery += " And [Group] < 6 Order By [Group], Meaning"
 
             dt = GetDataTable(strQuery, False, True, True, True, True, True, True, True, True, True, True)
 

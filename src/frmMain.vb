@@ -69,5 +69,35 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strVersion = My.Application.Info.Version.ToString
+
+        ' Reopens the screens that were open when the program last closed.
+        Dim dt As DataTable = GetDataTable("Select [Form] From WindowPositions Where [Open] = True", False)
+        For Each dr As DataRow In dt.Rows
+            Dim frm As Form = NewChild(dr("Form"))
+            If frm IsNot Nothing Then ShowChild(frm)
+        Next
+        ExecuteQuery("Update WindowPositions Set [Open] = False")
+    End Sub
+
+    ''' <summary>
+    ''' The screen that records itself open (SaveOpenState) under the title strTitle.
+    ''' </summary>
+    Private Function NewChild(ByVal strTitle As String) As Form
+        Select Case strTitle
+            Case "Kana Choice" : Return New frmKanaChoice With {.blnHiragana = True}
+            Case "Kana Reading Practice" : Return New frmKanaRead With {.blnHiragana = True}
+            Case "Kanji Reading Practice" : Return New frmKanjiRead
+            Case "Kanji Reverse" : Return New frmKanjiReverse
+            Case "Sentences" : Return New frmSentences
+            Case "Dictionary Lookup" : Return New frmLookup
+            Case "Dictionary Lookup / List Creation" : Return New frmLookup2
+            Case "Vocabulary List Edit" : Return New frmVocabularyListsEdit
+        End Select
+        Return Nothing
+    End Function
+
+    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Each screen still open records itself as it closes with this window.
+        blnSaveState = True
     End Sub
 End Class

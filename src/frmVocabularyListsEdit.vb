@@ -224,7 +224,7 @@ Public Class frmVocabularyListsEdit
             ' short; the rows from each batch are merged into DT.
             If EntryString.Length > 500 Then
 
-                SQL = "SELECT Entries.EntryID, Entries.Romaji, Entries.Kana, Entries.Kanji, Meanings.Meaning FROM (Entries INNER JOIN EntriesMeanings ON Entries.EntryID = EntriesMeanings.EntryID) INNER JOIN Meanings ON EntriesMeanings.MeaningID = Meanings.MeaningID WHERE Entries.EntryID In (" & EntryString & ") Order By Kana;"
+                SQL = "SELECT Entries.EntryID, Entries.Romaji, Entries.Kana, Entries.Kanji, Meanings.Meaning FROM (Entries INNER JOIN EntriesMeanings ON Entries.EntryID = EntriesMeanings.EntryID) INNER JOIN Meanings ON EntriesMeanings.MeaningID = Meanings.MeaningID WHERE Entries.EntryID In (" & EntryString.TrimEnd(","c, " "c) & ") Order By Kana;"
                 DT2 = GetDataTable(SQL, False, True, True, True, True, True, True, True, True, True, True)
 
                 DT.Merge(DT2)
@@ -237,7 +237,7 @@ Public Class frmVocabularyListsEdit
 
         If EntryString <> String.Empty Then
 
-            SQL = "SELECT Entries.EntryID, Entries.Romaji, Entries.Kana, Entries.Kanji, Meanings.Meaning FROM (Entries INNER JOIN EntriesMeanings ON Entries.EntryID = EntriesMeanings.EntryID) INNER JOIN Meanings ON EntriesMeanings.MeaningID = Meanings.MeaningID WHERE Entries.EntryID In (" & EntryString & ") Order By Kana;"
+            SQL = "SELECT Entries.EntryID, Entries.Romaji, Entries.Kana, Entries.Kanji, Meanings.Meaning FROM (Entries INNER JOIN EntriesMeanings ON Entries.EntryID = EntriesMeanings.EntryID) INNER JOIN Meanings ON EntriesMeanings.MeaningID = Meanings.MeaningID WHERE Entries.EntryID In (" & EntryString.TrimEnd(","c, " "c) & ") Order By Kana;"
             DT2 = GetDataTable(SQL, False, True, True, True, True, True, True, True, True, True, True)
 
             DT.Merge(DT2)
