@@ -179,6 +179,9 @@ Public Class frmKanaPrint
                 MsgBox("To page may be no greater than 3")
                 Exit Sub
             End If
+            ' The preview leaves its own controller on the document under Mono, which would print to
+            ' the preview again instead of the printer.
+            PrintDocument1.PrintController = New StandardPrintController
             PrintDocument1.Print()
             ' The form closes after sending one print job.
             Me.Close()

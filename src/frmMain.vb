@@ -19,7 +19,7 @@ Public Class frmMain
         mnuKana.MenuItems.Add("-")
         AddChild(mnuKana, "Kana Match: Hiragana - Meaning", Function() New frmKanaMatch With {.blnHiragana = True})
         AddChild(mnuKana, "Kana Match: Katakana - Meaning", Function() New frmKanaMatch With {.blnKatakana = True})
-        AddChild(mnuKana, "Kana Match: Hiragana - Katakana", Function() New frmKanaMatch With {.blnHiragana = True, .blnKatakana = True})
+        AddChild(mnuKana, "Kana Match: Hiragana - Katakana", Function() New frmKanaMatch)
         mnuKana.MenuItems.Add("-")
         AddChild(mnuKana, "Kana Reading: Hiragana", Function() New frmKanaRead With {.blnHiragana = True})
         AddChild(mnuKana, "Kana Reading: Katakana", Function() New frmKanaRead With {.blnKatakana = True})

@@ -89,12 +89,12 @@ Public Class frmScores
 
     Private Sub cmdQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQuit.Click
         Me.blnContinue = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.blnContinue = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

@@ -3,6 +3,10 @@ Module Helpers
     ''' The message boxes that came up since the last OpenMain, closed as they came.
     ''' </summary>
     Public Boxes As New List(Of String)
+    ''' <summary>
+    ''' What to do with the next modal window other than a message box; it runs once.
+    ''' </summary>
+    Public OnDialog As Action(Of Form)
     Private WithEvents tmrBoxes As Timer
 
     ''' <summary>
@@ -11,8 +15,10 @@ Module Helpers
     ''' </summary>
     Public Function OpenMain() As frmMain
         Boxes.Clear()
+        OnDialog = Nothing
         blnSaveState = False
-        If tmrBoxes Is Nothing Then tmrBoxes = New Timer With {.Interval = 100, .Enabled = True}
+        If tmrBoxes IsNot Nothing Then tmrBoxes.Dispose()
+        tmrBoxes = New Timer With {.Interval = 100, .Enabled = True}
         Dim frm As New frmMain
         frm.Show()
         Application.DoEvents()
@@ -24,6 +30,11 @@ Module Helpers
             If frm.GetType.Name = "MessageBoxForm" Then
                 Boxes.Add(CStr(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
                 frm.Close()
+                Exit For
+            ElseIf frm.Modal AndAlso OnDialog IsNot Nothing Then
+                Dim actDialog As Action(Of Form) = OnDialog
+                OnDialog = Nothing
+                actDialog(frm)
                 Exit For
             End If
         Next
@@ -45,6 +56,38 @@ Module Helpers
         Next
         Throw New ArgumentException("No menu item " & strText)
     End Function
+
+    ''' <summary>
+    ''' Clicks ctl as a user would: its Click handlers run.
+    ''' </summary>
+    Public Sub ClickOn(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Types chKey into ctl as a user would: the form sees it first where its KeyPreview is set.
+    ''' </summary>
+    Public Sub TypeKey(ByVal ctl As Control, ByVal chKey As Char)
+        Dim e As New KeyPressEventArgs(chKey)
+        Dim mthKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If ctl.FindForm.KeyPreview AndAlso ctl IsNot ctl.FindForm Then mthKeyPress.Invoke(ctl.FindForm, {e})
+        If Not e.Handled Then mthKeyPress.Invoke(ctl, {e})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the button of the window frm whose text is strText.
+    ''' </summary>
+    Public Sub PressButton(ByVal frm As Control, ByVal strText As String)
+        For Each ctl As Control In frm.Controls
+            If TypeOf ctl Is Button AndAlso ctl.Text = strText Then
+                CType(ctl, Button).PerformClick()
+                Exit Sub
+            End If
+            PressButton(ctl, strText)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Lets the timers of the open screens run for intMilliseconds.
