@@ -55,7 +55,7 @@ Partial Class frmKanjiRead
         Me.lblKanji.Font = New System.Drawing.Font("MS Gothic", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblKanji.Location = New System.Drawing.Point(20, 12)
         Me.lblKanji.Name = "lblKanji"
-        Me.lblKanji.Size = New System.Drawing.Size(360, 24)
+        Me.lblKanji.Size = New System.Drawing.Size(360, 25)
         Me.lblKanji.TabIndex = 7
         '
         'Panel1

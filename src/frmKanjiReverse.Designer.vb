@@ -147,7 +147,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji1.ForeColor = System.Drawing.Color.Black
         Me.lblKanji1.Location = New System.Drawing.Point(16, 16)
         Me.lblKanji1.Name = "lblKanji1"
-        Me.lblKanji1.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji1.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji1.TabIndex = 131
         Me.lblKanji1.Tag = ""
         Me.lblKanji1.Text = "丐"
@@ -160,7 +160,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji2.ForeColor = System.Drawing.Color.Black
         Me.lblKanji2.Location = New System.Drawing.Point(88, 16)
         Me.lblKanji2.Name = "lblKanji2"
-        Me.lblKanji2.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji2.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji2.TabIndex = 132
         Me.lblKanji2.Tag = ""
         Me.lblKanji2.Text = "丐"
@@ -173,7 +173,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji3.ForeColor = System.Drawing.Color.Black
         Me.lblKanji3.Location = New System.Drawing.Point(160, 16)
         Me.lblKanji3.Name = "lblKanji3"
-        Me.lblKanji3.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji3.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji3.TabIndex = 133
         Me.lblKanji3.Tag = ""
         Me.lblKanji3.Text = "丐"
@@ -186,7 +186,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji4.ForeColor = System.Drawing.Color.Black
         Me.lblKanji4.Location = New System.Drawing.Point(232, 16)
         Me.lblKanji4.Name = "lblKanji4"
-        Me.lblKanji4.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji4.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji4.TabIndex = 134
         Me.lblKanji4.Tag = ""
         Me.lblKanji4.Text = "丐"
@@ -199,7 +199,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji5.ForeColor = System.Drawing.Color.Black
         Me.lblKanji5.Location = New System.Drawing.Point(16, 64)
         Me.lblKanji5.Name = "lblKanji5"
-        Me.lblKanji5.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji5.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji5.TabIndex = 135
         Me.lblKanji5.Tag = ""
         Me.lblKanji5.Text = "丐"
@@ -212,7 +212,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji6.ForeColor = System.Drawing.Color.Black
         Me.lblKanji6.Location = New System.Drawing.Point(88, 64)
         Me.lblKanji6.Name = "lblKanji6"
-        Me.lblKanji6.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji6.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji6.TabIndex = 136
         Me.lblKanji6.Tag = ""
         Me.lblKanji6.Text = "丐"
@@ -225,7 +225,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji7.ForeColor = System.Drawing.Color.Black
         Me.lblKanji7.Location = New System.Drawing.Point(160, 64)
         Me.lblKanji7.Name = "lblKanji7"
-        Me.lblKanji7.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji7.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji7.TabIndex = 137
         Me.lblKanji7.Tag = ""
         Me.lblKanji7.Text = "丐"
@@ -238,7 +238,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji8.ForeColor = System.Drawing.Color.Black
         Me.lblKanji8.Location = New System.Drawing.Point(232, 64)
         Me.lblKanji8.Name = "lblKanji8"
-        Me.lblKanji8.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji8.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji8.TabIndex = 138
         Me.lblKanji8.Tag = ""
         Me.lblKanji8.Text = "丐"
@@ -286,7 +286,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji10.ForeColor = System.Drawing.Color.Black
         Me.lblKanji10.Location = New System.Drawing.Point(88, 112)
         Me.lblKanji10.Name = "lblKanji10"
-        Me.lblKanji10.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji10.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji10.TabIndex = 140
         Me.lblKanji10.Tag = ""
         Me.lblKanji10.Text = "丐"
@@ -299,7 +299,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji11.ForeColor = System.Drawing.Color.Black
         Me.lblKanji11.Location = New System.Drawing.Point(160, 112)
         Me.lblKanji11.Name = "lblKanji11"
-        Me.lblKanji11.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji11.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji11.TabIndex = 141
         Me.lblKanji11.Tag = ""
         Me.lblKanji11.Text = "丐"
@@ -312,7 +312,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji9.ForeColor = System.Drawing.Color.Black
         Me.lblKanji9.Location = New System.Drawing.Point(16, 112)
         Me.lblKanji9.Name = "lblKanji9"
-        Me.lblKanji9.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji9.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji9.TabIndex = 139
         Me.lblKanji9.Tag = ""
         Me.lblKanji9.Text = "丐"
@@ -325,7 +325,7 @@ Partial Class frmKanjiReverse
         Me.lblKanji12.ForeColor = System.Drawing.Color.Black
         Me.lblKanji12.Location = New System.Drawing.Point(232, 112)
         Me.lblKanji12.Name = "lblKanji12"
-        Me.lblKanji12.Size = New System.Drawing.Size(56, 48)
+        Me.lblKanji12.Size = New System.Drawing.Size(56, 49)
         Me.lblKanji12.TabIndex = 142
         Me.lblKanji12.Tag = ""
         Me.lblKanji12.Text = "丐"

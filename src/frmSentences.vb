@@ -145,7 +145,7 @@ Public Class frmSentences
 
     Private Sub lblNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblNext.Click
         intPlace += 1
-        If intPlace = dt.Rows.Count Then intPlace = 1
+        If intPlace = dt.Rows.Count Then intPlace = 0
         DisplaySentence()
     End Sub
 

@@ -1,0 +1,166 @@
+Public Class KanjiTests
+    Private Function Choices(ByVal frmReverse As frmKanjiReverse) As List(Of Label)
+        Return Enumerable.Range(1, 12).Select(Function(i) CType(frmReverse.Controls.Find("lblKanji" & i, True)(0), Label)).ToList
+    End Function
+
+    <Fact>
+    Public Sub KanjiReadingAcceptsAnyReadingOfTheWordAndShowsThemOnTheThirdMiss()
+        Using frm As frmMain = OpenMain()
+            Dim frmRead As frmKanjiRead = Click(frm, "Kanji Reading")
+            Dim lblMeanings() As Label = {frmRead.lblMeaning1, frmRead.lblMeaning2, frmRead.lblMeaning3, frmRead.lblMeaning4, frmRead.lblMeaning5}
+            Dim lstShown As New List(Of String)
+            For intEntry As Integer = 1 To 30
+                lstShown.Add(frmRead.lblKanji.Text)
+                Assert.StartsWith("- ", frmRead.lblMeaning1.Text)
+                ClickOn(frmRead.lblForward)
+            Next
+            ' Grade index 0 only: no kana-only word, nothing of a later grade.
+            Assert.DoesNotContain("ありがとう", lstShown)
+            Assert.DoesNotContain("食べる", lstShown)
+
+            frmRead.ddlGrade.SelectedIndex = 1
+            Do Until frmRead.lblKanji.Text = "日"
+                ClickOn(frmRead.lblForward)
+            Loop
+            Assert.Equal({"- day", "- sun", ""}, lblMeanings.Take(3).Select(Function(l) l.Text).OrderBy(Function(s) s <> "- day").ThenBy(Function(s) s <> "- sun"))
+            frmRead.txtInput.Text = "ka"
+            For intMiss As Integer = 1 To 3
+                TypeKey(frmRead.txtInput, ChrW(13))
+                Assert.Equal(Color.Red, frmRead.txtInput.BackColor)
+                Wait(1100)
+            Next
+            Assert.Equal({"- hi", "- hi", ""}, lblMeanings.Take(3).Select(Function(l) l.Text))
+            frmRead.txtInput.Text = "hi"
+            TypeKey(frmRead.txtInput, ChrW(13))
+            Assert.Equal(Color.YellowGreen, frmRead.txtInput.BackColor)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KanjiReverseAdvancesOnTheRightKanjiAndMarksTheThirdMiss()
+        Using frm As frmMain = OpenMain()
+            Dim frmReverse As frmKanjiReverse = Click(frm, "Kanji Reverse: by Kun")
+            Wait(100)
+            Assert.Equal("ひと、ひと.つ", frmReverse.lblMeaning.Text)
+            Assert.Equal("77", frmReverse.lblTotal.Text)
+            Assert.Equal(12, Choices(frmReverse).Select(Function(l) l.Text).Distinct.Count)
+            ClickOn(Choices(frmReverse).First(Function(l) l.Text = "一"))
+            Wait(450)
+            Assert.Equal("2", frmReverse.lblCurrent.Text)
+            Assert.Equal("1", frmReverse.lblCorrect.Text)
+
+            Dim strAnswer As String = frmReverse.lblMeaning.Tag
+            Dim lblWrong As Label = Choices(frmReverse).First(Function(l) l.Text <> strAnswer)
+            For intMiss As Integer = 1 To 3
+                ClickOn(lblWrong)
+                Assert.Equal(Color.Red, lblWrong.BackColor)
+                If intMiss < 3 Then Wait(850)
+            Next
+            Assert.Equal(Color.Yellow, Choices(frmReverse).First(Function(l) l.Text = strAnswer).BackColor)
+            Wait(3200)
+            Assert.Equal("3", frmReverse.lblCurrent.Text)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KanjiReverseTakesItsSetFromGradeOrJlptAndChallengingChoicesFromTheAnswersGroup()
+        Using frm As frmMain = OpenMain()
+            Dim frmReverse As frmKanjiReverse = Click(frm, "Kanji Reverse: by Meaning")
+            Assert.Equal("one", frmReverse.lblMeaning.Text)
+            Assert.Equal("80", frmReverse.lblTotal.Text)
+
+            frmReverse.cboDifficulty.SelectedIndex = 1
+            Assert.Equal("one", frmReverse.lblMeaning.Text)
+            Assert.All(Choices(frmReverse), Sub(l) Assert.Contains(l.Text, "一二三四五六七八九十百千円"))
+            frmReverse.cboDifficulty.SelectedIndex = 0
+
+            frmReverse.ddlGrade.SelectedIndex = 1
+            Assert.Equal("10", frmReverse.lblTotal.Text)
+            frmReverse.ddlJLPT.SelectedIndex = 2
+            Assert.Equal("90", frmReverse.lblTotal.Text)
+            frmReverse.chkExclude.Checked = True
+            Assert.Equal("6", frmReverse.lblTotal.Text)
+            Assert.Equal(6, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StrokeOrderShowsTheChosenKanjisStrokesOpensTheRulesAndPrintsTheSheet()
+        Using frm As frmMain = OpenMain()
+            Dim frmStrokes As frmKanjiStrokeOrder = Click(frm, "Kanji Stroke Order")
+            Assert.Equal(12, frmStrokes.cboKanji.Items.Count)
+            frmStrokes.cboKanji.Text = "山"
+            TypeKey(frmStrokes.cboKanji, ChrW(13))
+            Assert.Equal("山", frmStrokes.strID)
+            Assert.NotNull(frmStrokes.picStroke3.Image)
+            Assert.Null(frmStrokes.picStroke4.Image)
+
+            Dim intPages As Integer
+            AddHandler frmStrokes.PrintDocument1.PrintPage, Sub(s, e) intPages += 1
+            OnDialog = Sub(f) PressButton(f, "OK")
+            PressButton(frmStrokes, "Print Practice Sheet")
+            Wait(300)
+            Assert.Equal(1, intPages)
+
+            PressButton(frmStrokes, "View Rules")
+            Assert.IsType(Of frmKanjiStrokeOrderRules)(frm.ActiveMdiChild)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SentencesShowKanjiWithMeaningsAndTheirMenuListsCompoundsIdiomsAndEntries()
+        Using frm As frmMain = OpenMain()
+            Dim frmSentence As frmSentences = Click(frm, "Sentences")
+            Assert.Equal("ありがとう。", frmSentence.lblSentence.Text)
+            Assert.Equal(String.Empty, frmSentence.lblKanji1.Text)
+            ClickOn(frmSentence.lblNext)
+            Assert.Equal("山。", frmSentence.lblSentence.Text)
+            Assert.Equal("mountain", frmSentence.ToolTip1.GetToolTip(frmSentence.lblKanji1))
+
+            Assert.False(frmSentence.lblAnswer.Visible)
+            ClickOn(frmSentence.lblShowAnswer)
+            Assert.True(frmSentence.lblAnswer.Visible)
+            Assert.Equal("A mountain.", frmSentence.lblAnswer.Text)
+
+            ClickOn(frmSentence.lblNext)
+            ClickOn(frmSentence.lblNext)
+            Assert.Equal("ありがとう。", frmSentence.lblSentence.Text)
+
+            frmSentence.ddlGrade.SelectedIndex = 2
+            Assert.Equal("花は赤い。", frmSentence.lblSentence.Text)
+            Assert.Equal({"花", "赤"}, {frmSentence.lblKanji1.Text, frmSentence.lblKanji2.Text})
+            Assert.Equal(String.Empty, frmSentence.lblKanji3.Text)
+
+            Dim mthMouseDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            frmSentence.cmKanji.GetType.GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmSentence.cmKanji, {EventArgs.Empty})
+            Assert.False(frmSentence.mnuItemsStrokeOrder.Enabled)
+            Dim strRows As New List(Of String)
+            For Each mnuItem As MenuItem In {frmSentence.mnuItemsCompounds, frmSentence.mnuItemsIdioms, frmSentence.mnuItemsEntries}
+                mnuItem.PerformClick()
+                Application.DoEvents()
+                Dim dgv As DataGridView = frm.ActiveMdiChild.Controls.OfType(Of DataGridView).Single
+                strRows.Add(frm.ActiveMdiChild.Text & ": " & String.Join(", ", dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Kanji").Value & " " & r.Cells("Kana").Value & " " & r.Cells("Meaning").Value)))
+            Next
+            Assert.Equal({"Kanji Compounds: 花火 はなび fireworks, 生花 いけばな flower arrangement",
+                          "Kanji Idioms: 花鳥風月 かちょうふうげつ the beauties of nature",
+                          "Kanji Entries: 花 はな flower, 花火 はなび fireworks"}, strRows)
+
+            frmSentence.Activate()
+            mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            frmSentence.ddlGrade.SelectedIndex = 0
+            ClickOn(frmSentence.lblNext)
+            mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            frmSentence.cmKanji.GetType.GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmSentence.cmKanji, {EventArgs.Empty})
+            Assert.True(frmSentence.mnuItemsStrokeOrder.Enabled)
+            frmSentence.mnuItemsStrokeOrder.PerformClick()
+            Application.DoEvents()
+            Assert.Equal("山", CType(frm.ActiveMdiChild, frmKanjiStrokeOrder).strID)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+End Class
