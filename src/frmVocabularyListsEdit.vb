@@ -204,6 +204,8 @@ Public Class frmVocabularyListsEdit
         Dim Entry As String
         Dim EntryNumber As Long
 
+        ' Removing the chosen list (rename, delete) leaves no list chosen and no file to read.
+        If cboLists.SelectedIndex = -1 Then Exit Sub
         F = New IO.FileStream(Application.StartupPath & "\Lists\" & cboLists.Text, IO.FileMode.Open)
         RS = New IO.StreamReader(F)
 

@@ -4,7 +4,7 @@ Module Helpers
     ''' </summary>
     Public Boxes As New List(Of String)
     ''' <summary>
-    ''' What to do with the next modal window other than a message box; it runs once.
+    ''' What to do with the next modal window, a message box too; it runs once.
     ''' </summary>
     Public OnDialog As Action(Of Form)
     Private WithEvents tmrBoxes As Timer
@@ -27,14 +27,14 @@ Module Helpers
 
     Private Sub tmrBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrBoxes.Tick
         For Each frm As Form In Application.OpenForms
-            If frm.GetType.Name = "MessageBoxForm" Then
-                Boxes.Add(CStr(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
-                frm.Close()
-                Exit For
-            ElseIf frm.Modal AndAlso OnDialog IsNot Nothing Then
+            If frm.Modal AndAlso OnDialog IsNot Nothing Then
                 Dim actDialog As Action(Of Form) = OnDialog
                 OnDialog = Nothing
                 actDialog(frm)
+                Exit For
+            ElseIf frm.GetType.Name = "MessageBoxForm" Then
+                Boxes.Add(CStr(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
+                frm.Close()
                 Exit For
             End If
         Next
