@@ -136,8 +136,11 @@ Public Class KanjiTests
             Assert.Equal(String.Empty, frmSentence.lblKanji3.Text)
 
             Dim mthMouseDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
-            frmSentence.cmKanji.GetType.GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmSentence.cmKanji, {EventArgs.Empty})
+            Dim actRightClick As Action = Sub()
+                                              mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+                                              GetType(ContextMenu).GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmSentence.cmKanji, {EventArgs.Empty})
+                                          End Sub
+            actRightClick()
             Assert.False(frmSentence.mnuItemsStrokeOrder.Enabled)
             Dim strRows As New List(Of String)
             For Each mnuItem As MenuItem In {frmSentence.mnuItemsCompounds, frmSentence.mnuItemsIdioms, frmSentence.mnuItemsEntries}
@@ -154,8 +157,7 @@ Public Class KanjiTests
             mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
             frmSentence.ddlGrade.SelectedIndex = 0
             ClickOn(frmSentence.lblNext)
-            mthMouseDown.Invoke(frmSentence.lblKanji1, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
-            frmSentence.cmKanji.GetType.GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmSentence.cmKanji, {EventArgs.Empty})
+            actRightClick()
             Assert.True(frmSentence.mnuItemsStrokeOrder.Enabled)
             frmSentence.mnuItemsStrokeOrder.PerformClick()
             Application.DoEvents()
