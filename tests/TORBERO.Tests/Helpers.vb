@@ -90,6 +90,13 @@ Module Helpers
     End Sub
 
     ''' <summary>
+    ''' The labels strName & 1 to strName & intCount of frm, in order.
+    ''' </summary>
+    Public Function Numbered(ByVal frm As Form, ByVal strName As String, ByVal intCount As Integer) As List(Of Label)
+        Return Enumerable.Range(1, intCount).Select(Function(i) CType(frm.Controls.Find(strName & i, True)(0), Label)).ToList
+    End Function
+
+    ''' <summary>
     ''' Lets the timers of the open screens run for intMilliseconds.
     ''' </summary>
     Public Sub Wait(ByVal intMilliseconds As Integer)

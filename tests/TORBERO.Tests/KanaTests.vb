@@ -3,7 +3,7 @@ Public Class KanaTests
     Public Sub KanaChoiceAdvancesOnTheRightChoiceAndShowsTheAnswerAfterThreeMisses()
         Using frm As frmMain = OpenMain()
             Dim frmChoice As frmKanaChoice = Click(frm, "Kana Choice: Hiragana")
-            Dim lblChoices() As Label = {frmChoice.lblMeaning1, frmChoice.lblMeaning2, frmChoice.lblMeaning3, frmChoice.lblMeaning4, frmChoice.lblMeaning5, frmChoice.lblMeaning6, frmChoice.lblMeaning7, frmChoice.lblMeaning8}
+            Dim lblChoices As List(Of Label) = Numbered(frmChoice, "lblMeaning", 8)
             Assert.Equal("あ", frmChoice.lblCharacter.Text)
             Assert.Equal("106", frmChoice.lblTotal.Text)
 
@@ -36,7 +36,7 @@ Public Class KanaTests
     Public Sub KanaChoiceRetryRunsOnlyTheMissedKana()
         Using frm As frmMain = OpenMain()
             Dim frmChoice As frmKanaChoice = Click(frm, "Kana Choice: Katakana (reversed)")
-            Dim lblChoices() As Label = {frmChoice.lblMeaning1, frmChoice.lblMeaning2, frmChoice.lblMeaning3, frmChoice.lblMeaning4, frmChoice.lblMeaning5, frmChoice.lblMeaning6, frmChoice.lblMeaning7, frmChoice.lblMeaning8}
+            Dim lblChoices As List(Of Label) = Numbered(frmChoice, "lblMeaning", 8)
             For Each chk As CheckBox In {frmChoice.chk2, frmChoice.chk3, frmChoice.chk4, frmChoice.chk5, frmChoice.chk6, frmChoice.chk7, frmChoice.chk8, frmChoice.chk9, frmChoice.chk10}
                 chk.Checked = False
             Next
@@ -66,7 +66,7 @@ End Class
 
 Public Class KanaMatchTests
     Private Function Tiles(ByVal frmMatch As Form) As List(Of Label)
-        Return Enumerable.Range(1, 20).Select(Function(i) CType(frmMatch.Controls.Find("lblKana" & i, True)(0), Label)).ToList
+        Return Numbered(frmMatch, "lblKana", 20)
     End Function
 
     ''' <summary>

@@ -1,6 +1,6 @@
 Public Class KanjiTests
     Private Function Choices(ByVal frmReverse As frmKanjiReverse) As List(Of Label)
-        Return Enumerable.Range(1, 12).Select(Function(i) CType(frmReverse.Controls.Find("lblKanji" & i, True)(0), Label)).ToList
+        Return Numbered(frmReverse, "lblKanji", 12)
     End Function
 
     <Fact>
