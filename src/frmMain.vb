@@ -86,6 +86,8 @@ Public Class frmMain
         Select Case strTitle
             Case "Kana Choice" : Return New frmKanaChoice With {.blnHiragana = True}
             Case "Kana Reading Practice" : Return New frmKanaRead With {.blnHiragana = True}
+            Case "Kana Reading Practice (Hiragana)" : Return New frmKanaRead With {.blnHiragana = True, .Text = strTitle}
+            Case "Kana Reading Practice (Katakana)" : Return New frmKanaRead With {.blnKatakana = True, .Text = strTitle}
             Case "Kanji Reading Practice" : Return New frmKanjiRead
             Case "Kanji Reverse" : Return New frmKanjiReverse
             Case "Sentences" : Return New frmSentences

@@ -31,6 +31,7 @@ Public Class frmVersionCheck
             ' them go into str.
             count = readStream.Read(read, 0, 10)
             str = New String(read, 0, count)
+            response.Close()
         Catch ex As Exception
             lblResult.Text = "Error connecting to server."
         End Try

@@ -172,7 +172,6 @@ Public Class frmVocabularyListsEdit
 
                     ListPath = Application.StartupPath & "\Lists\"
                     System.IO.File.Move(ListPath & cboLists.Text, ListPath & NewListName)
-                    System.IO.File.Delete(ListPath & cboLists.Text)
 
                     cboLists.Items.Remove(cboLists.Text)
                     cboLists.Items.Add(NewListName)

@@ -126,6 +126,12 @@ Public Class DictionaryTests
             Assert.Equal({"11", "22"}, IO.File.ReadAllLines(IO.Path.Combine(strFolder, "Water")).OrderBy(Function(s) s))
             Assert.Equal("Water", frmEdit.cboLists.Text)
             Assert.Equal("2 entries", frmEdit.lblCount.Text)
+            ' OK on the unchanged name keeps the list.
+            AnswerInput("Water")
+            PressButton(frmEdit, "Rename list")
+            Wait(300)
+            Assert.True(IO.File.Exists(IO.Path.Combine(strFolder, "Water")))
+            Assert.Empty(Boxes)
 
             OnDialog = Sub(f) PressButton(f, "No")
             PressButton(frmEdit, "Delete list")
@@ -219,11 +225,14 @@ Public Class ToolTests
                 Assert.Equal({"Request has failed."}, Boxes)
                 frmCheck.Close()
 
+                ' A second and a third check in the same run answer too.
                 IO.File.WriteAllText(IO.Path.Combine(strFolder, "files", "Version.txt"), strVersion & vbCrLf)
-                frmCheck = Click(frm, "Version Check")
-                Wait(1500)
-                Assert.Equal("You have the most current version.", frmCheck.lblResult.Text)
-                frmCheck.Close()
+                For intCheck As Integer = 2 To 3
+                    frmCheck = Click(frm, "Version Check")
+                    Wait(1500)
+                    Assert.Equal("You have the most current version.", frmCheck.lblResult.Text)
+                    frmCheck.Close()
+                Next
 
                 Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18081")
                 Click(frm, "Version Check")
