@@ -93,6 +93,7 @@ Partial Public Class frmKanaChoice
         Me.lblCurrent = New System.Windows.Forms.Label
         Me.lblTotal = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ToolTip1.ShowAlways = True
         Me.lblRetry = New System.Windows.Forms.Label
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label14 = New System.Windows.Forms.Label
@@ -326,7 +327,7 @@ Partial Public Class frmKanaChoice
         Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label14.Location = New System.Drawing.Point(39, 85)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(54, 9)
+        Me.Label14.Size = New System.Drawing.Size(54, 10)
         Me.Label14.TabIndex = 189
         Me.Label14.Text = "increments"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -221,6 +221,7 @@ Public Class frmKanaChoice
                 blnGuessing = True
                 Dim dRows() As DataRow = dt.Select("Incorrect = True")
                 If dRows.Length > 0 Then
+                    lblRetry.BringToFront()
                     lblRetry.Visible = True
                     blnFinished = True
                 End If
@@ -242,6 +243,7 @@ Public Class frmKanaChoice
                 blnGuessing = True
                 Dim drays As DataRow() = dt.Select("Incorrect = True")
                 If drays.Length > 0 Then
+                    lblRetry.BringToFront()
                     lblRetry.Visible = True
                     blnFinished = True
                 End If

@@ -78,7 +78,7 @@ Public Class frmKanaPrint
                 ' 60-unit band each.
                 intTextY += 60
                 ' With the left margin of 50 this lands at x=730, just right of the tenth box.
-                e.Graphics.DrawString(CStr(dt.Rows(intPlace).Item("Kana")), fntArial, bshBrush, intX + 680, intTextY + 4)
+                DrawPrintString(e.Graphics, CStr(dt.Rows(intPlace).Item("Kana")), fntArial, bshBrush, intX + 680, intTextY + 4)
                 If Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then 'is there a picture?
                     bytKana = CType(dt.Rows(intPlace).Item("Picture"), Byte())
                     bmpKana = New System.IO.MemoryStream(bytKana)

@@ -31,6 +31,7 @@ Partial Class frmKanjiRead
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ToolTip1.ShowAlways = True
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ddlGrade = New System.Windows.Forms.ComboBox()
         Me.lblMeaning2 = New System.Windows.Forms.Label()

@@ -97,6 +97,7 @@ Partial Class frmKanjiReverse
         Me.lblTotal = New System.Windows.Forms.Label()
         Me.lblCorrect = New System.Windows.Forms.Label()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ToolTip1.ShowAlways = True
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.ddlJLPT = New System.Windows.Forms.ComboBox()
         Me.Label21 = New System.Windows.Forms.Label()

@@ -186,13 +186,13 @@ Partial Public Class frmKanjiStrokeOrder
                 strField = IIf(IsDBNull(dtBrief.Rows(0)("Meaning")), String.Empty, dtBrief.Rows(0)("Meaning"))
                 ' These lines start at 863 and step 13, which places them below the bottom of the
                 ' grid at 765.
-                e.Graphics.DrawString("Meaning: " & strField, Font, brush, 0, 863)
+                DrawPrintString(e.Graphics, "Meaning: " & strField, Font, brush, 0, 863)
                 strField = IIf(IsDBNull(dtBrief.Rows(0)("On")), String.Empty, dtBrief.Rows(0)("On"))
-                e.Graphics.DrawString("On: " & strField, Font, brush, 0, 876)
+                DrawPrintString(e.Graphics, "On: " & strField, Font, brush, 0, 876)
                 strField = IIf(IsDBNull(dtBrief.Rows(0)("Kun")), String.Empty, dtBrief.Rows(0)("Kun"))
-                e.Graphics.DrawString("Kun: " & strField, Font, brush, 0, 889)
+                DrawPrintString(e.Graphics, "Kun: " & strField, Font, brush, 0, 889)
                 strField = IIf(IsDBNull(dtBrief.Rows(0)("Nanori")), String.Empty, dtBrief.Rows(0)("Nanori"))
-                e.Graphics.DrawString("Nanori: " & strField, Font, brush, 0, 902)
+                DrawPrintString(e.Graphics, "Nanori: " & strField, Font, brush, 0, 902)
 
                 Dim intWSpace As Integer = 160
                 Dim intHSpace As Integer = 0

@@ -140,6 +140,7 @@ Partial Class frmSentences
         Me.lblNext = New System.Windows.Forms.Label
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ToolTip1.ShowAlways = True
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.lblShowAnswer = New System.Windows.Forms.Label
         Me.lblAnswer = New System.Windows.Forms.Label

@@ -127,6 +127,7 @@ Public Class frmSentences
                 If blnFound = False Then
                     hTable.Item(intTotal).Enabled = True
                     hTable.Item(intTotal).Text = strChar
+                    hTable.Item(intTotal).BringToFront()
                     Dim sel As DataRow() = dtKanji.Select("ID = '" & strChar & "'")
                     If sel.Length > 0 Then
                         ToolTip1.SetToolTip(hTable.Item(intTotal), sel(0).Item("Meaning"))

@@ -137,6 +137,19 @@ Module modShared
     End Function
 
     ''' <summary>
+    ''' Draws strText on a printed page at (sngX, sngY) as DrawString would, as a path of the
+    ''' font's outline (its size in points in the page's hundredths of an inch), so that on paper
+    ''' it lands where the preview shows it: Mono's printer places DrawString text at 100/72 of
+    ''' the position that the same coordinates give lines and pictures.
+    ''' </summary>
+    Public Sub DrawPrintString(ByVal g As Graphics, ByVal strText As String, ByVal fnt As Font, ByVal bsh As Brush, ByVal sngX As Single, ByVal sngY As Single)
+        Using pth As New Drawing2D.GraphicsPath
+            pth.AddString(strText, fnt.FontFamily, fnt.Style, fnt.SizeInPoints * 100 / 72, New PointF(sngX, sngY), StringFormat.GenericDefault)
+            g.FillPath(bsh, pth)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Used to show and hide the reading for a Label
     ''' on mouse over/out
     ''' </summary>

@@ -50,6 +50,7 @@ Public Class KanaTests
             Assert.Equal("restart", frmChoice.lblCharacter.Text)
             Assert.Equal("10", frmChoice.lblCorrect.Text)
             Assert.True(frmChoice.lblRetry.Visible)
+            Assert.Equal(0, frmChoice.Controls.GetChildIndex(frmChoice.lblRetry))
 
             ClickOn(frmChoice.lblRetry)
             Wait(400)
