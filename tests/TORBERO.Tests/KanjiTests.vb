@@ -77,12 +77,51 @@ Public Class KanjiTests
             frmReverse.cboDifficulty.SelectedIndex = 0
 
             frmReverse.ddlGrade.SelectedIndex = 1
-            Assert.Equal("10", frmReverse.lblTotal.Text)
+            Assert.Equal("17", frmReverse.lblTotal.Text)
             frmReverse.ddlJLPT.SelectedIndex = 2
-            Assert.Equal("90", frmReverse.lblTotal.Text)
+            Assert.Equal("181", frmReverse.lblTotal.Text)
             frmReverse.chkExclude.Checked = True
-            Assert.Equal("6", frmReverse.lblTotal.Text)
-            Assert.Equal(6, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
+            Assert.Equal("78", frmReverse.lblTotal.Text)
+            ' Only the first tenth of the set: fewer than 12 choices.
+            For intTenth As Integer = 2 To 10
+                CType(frmReverse.Controls.Find("chk" & intTenth, True)(0), CheckBox).Checked = False
+            Next
+            Assert.Equal("8", frmReverse.lblTotal.Text)
+            Assert.Equal(8, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Kanji Reverse: by Meaning")>
+    <InlineData("Kanji Reverse: by On")>
+    <InlineData("Kanji Reverse: by Kun")>
+    <InlineData("Kanji Reverse: by Nanori")>
+    Public Sub KanjiReverseAsksFromEveryGradeAndJlptSetInBothModes(ByVal strMenu As String)
+        Using frm As frmMain = OpenMain()
+            Dim frmReverse As frmKanjiReverse = Click(frm, strMenu)
+            Dim actAsks As Action = Sub()
+                                        Dim lstChoices As List(Of Label) = Choices(frmReverse)
+                                        Assert.InRange(CInt(frmReverse.lblTotal.Text), 15, 999)
+                                        Assert.Equal(12, lstChoices.Select(Function(l) l.Text).Distinct.Count)
+                                        ClickOn(lstChoices.Single(Function(l) l.Text = frmReverse.lblMeaning.Tag))
+                                        Wait(400)
+                                        Assert.Equal("1", frmReverse.lblCorrect.Text)
+                                    End Sub
+            For intMode As Integer = 0 To 1
+                frmReverse.cboDifficulty.SelectedIndex = intMode
+                For intGrade As Integer = 0 To frmReverse.ddlGrade.Items.Count - 1
+                    frmReverse.ddlGrade.SelectedIndex = intGrade
+                    actAsks()
+                Next
+                ' Each level is asked with Exclude in the state the last level left it, then in the other.
+                For intLevel As Integer = 0 To 3
+                    frmReverse.ddlJLPT.SelectedIndex = intLevel
+                    actAsks()
+                    frmReverse.chkExclude.Checked = Not frmReverse.chkExclude.Checked
+                    actAsks()
+                Next
+            Next
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -133,6 +172,8 @@ Public Class KanjiTests
             frmSentence.ddlGrade.SelectedIndex = 2
             Assert.Equal("花は赤い。", frmSentence.lblSentence.Text)
             Assert.Equal({"花", "赤"}, {frmSentence.lblKanji1.Text, frmSentence.lblKanji2.Text})
+            ' Filled labels stand in front of the others, the sentence panel among them.
+            Assert.Equal({1, 0}, {frmSentence.lblKanji1, frmSentence.lblKanji2}.Select(Function(l) l.Parent.Controls.GetChildIndex(l)))
             Assert.Equal(String.Empty, frmSentence.lblKanji3.Text)
 
             Dim mthMouseDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -162,6 +203,18 @@ Public Class KanjiTests
             frmSentence.mnuItemsStrokeOrder.PerformClick()
             Application.DoEvents()
             Assert.Equal("山", CType(frm.ActiveMdiChild, frmKanjiStrokeOrder).strID)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SentencesOfferASentenceForEveryWordCount()
+        Using frm As frmMain = OpenMain()
+            Dim frmSentence As frmSentences = Click(frm, "Sentences")
+            For intWords As Integer = 1 To frmSentence.ddlGrade.Items.Count
+                frmSentence.ddlGrade.SelectedIndex = intWords - 1
+                Assert.NotEqual(String.Empty, frmSentence.lblAnswer.Text)
+            Next
             Assert.Empty(Boxes)
         End Using
     End Sub

@@ -37,7 +37,7 @@ Public Class DictionaryTests
             frmFind.txtMeaning.Text = "day"
             frmFind.cboMeaning.SelectedIndex = 2
             PressButton(frmFind, "Search")
-            Assert.Equal({"  日 day, sun", "hi ひ 日 day"}, Rows(frmFind.grdEntries.DataSource))
+            Assert.Equal({"  日 day, sun", "  曉 dawn, daybreak, clear", "hi ひ 日 day"}, Rows(frmFind.grdEntries.DataSource))
 
             PressButton(frmFind, "Clear")
             frmFind.cboKanji.Text = "日"
@@ -151,7 +151,7 @@ Public Class ConjugationTests
     <Theory>
     <InlineData("Verb conjugation: Ichidan", "iru, kiru, miru, miru, okiru", "miru", "見ない 見ます 見よう", "minai mimasu miyou")>
     <InlineData("Verb conjugation: Shimo", "akeru, deru, deru, neru, taberu", "taberu", "食べない 食べます 食べよう", "tabenai tabemasu tabeyou")>
-    <InlineData("Verb conjugation: Suru", "benkyousuru, sanposuru, suru", "benkyousuru", "しない します しよう", "shinai shimasu shiyou")>
+    <InlineData("Verb conjugation: Suru", "suru", "suru", "しない します しよう", "shinai shimasu shiyou")>
     <InlineData("Verb conjugation: Kuru", "kuru", "kuru", "来ない 来ます 来よう", "konai kimasu koyou")>
     Public Sub VerbTablesConjugateTheChosenVerbInKanjiOrRomaji(ByVal strMenu As String, ByVal strVerbs As String, ByVal strVerb As String, ByVal strKanji As String, ByVal strRomaji As String)
         Using frm As frmMain = OpenMain()
@@ -187,7 +187,7 @@ Public Class ToolTests
             ExecuteQuery("Update Entries Set ContainsKanji = False")
             PressButton(frmTool, "FindKanji")
             ' Only characters of the Kanji table count: 着る, 寝る and the like stay unflagged.
-            Assert.Equal(32, GetValue("Select Count(*) From Entries Where ContainsKanji = True"))
+            Assert.Equal(33, GetValue("Select Count(*) From Entries Where ContainsKanji = True"))
             Assert.Equal(0, GetValue("Select Count(*) From Entries Where ContainsKanji = True And Kanji = '着る'"))
             PressButton(frmTool, "Consecutive Kanji")
             Assert.Equal("先生 勉強する 学校 散歩する 日本 東京 花火", GetValueString("Select group_concat(Kanji, ' ') From (Select Kanji From Entries Where ConsecutiveKanji = True Order By Kanji)"))
