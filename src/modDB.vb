@@ -62,15 +62,13 @@ Module modDB
         Dim dbConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Japanese.mdb")
         Dim dbComm As New System.Data.OleDb.OleDbCommand
 
-        ' Errors are caught and discarded with no message, so callers cannot tell whether the
-        ' statement ran.
         Try
             dbConn.Open()
             dbComm.CommandText = strSQL
             dbComm.Connection = dbConn
             dbComm.ExecuteNonQuery()
         Catch ex As Exception
-
+            ReportError("modDB.ExecuteQuery", ex)
         Finally
             dbConn.Close()
             dbConn.Dispose()
@@ -154,9 +152,9 @@ Module modDB
             ' intTemp is 0 only when all ten flags are True. Any False flag means at least one
             ' tenth is cut, and the rows are renumbered afterwards.
             If intTemp <> 0 Then
-                ' The "/" division result is rounded to the nearest Integer, not truncated. For
-                ' example, 47 rows give 4.7, which becomes 5 rows per tenth.
-                hiiLoops = dt.Rows.Count / 10
+                ' Each of the first nine tenths holds Count \ 10 rows and the tenth takes the rest;
+                ' for example, 47 rows give 4 rows per tenth and 11 in the last.
+                hiiLoops = dt.Rows.Count \ 10
                 If bln10 = False Then
                     For i = 0 To hiiLoops - 1
                         ' Only removes rows while any remain past the ninth tenth.
@@ -165,8 +163,8 @@ Module modDB
                         End If
                     Next
 
-                    For i = hiiLoops * 9 + 1 To dt.Rows.Count - 1
-                        dt.Rows.RemoveAt(i)
+                    For i = hiiLoops * 9 To dt.Rows.Count - 1
+                        dt.Rows.RemoveAt(hiiLoops * 9)
                     Next
                 End If
 

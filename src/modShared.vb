@@ -9,6 +9,9 @@ Module modShared
     Public blnHide As Boolean
     Public strFont As String
     Public strVersion As String
+    ' The two fonts ShowTag switches a label between, made once and shared by every label.
+    Private fntTagHidden As New System.Drawing.Font("Ms Gothic", 20.25, Drawing.FontStyle.Regular)
+    Private fntTagShown As New System.Drawing.Font("Ms Gothic", 15.0, Drawing.FontStyle.Regular)
 
     ''' <summary>
     ''' Static event KanaClicked
@@ -23,7 +26,7 @@ Module modShared
         ' reports errors the same way. Only the first line names the caller.
         Dim strMessage As String
         strMessage = "Error in " & strName & ":" & vbCrLf
-        strMessage &= "Message: " & ex.Message.ToString
+        strMessage &= "Message: " & ex.Message.ToString & vbCrLf
         strMessage &= "Source: " & ex.Source.ToString & vbCrLf
         strMessage &= "Stack trace: " & ex.StackTrace.ToString & vbCrLf
 
@@ -60,8 +63,8 @@ Module modShared
         Dim strSQL As String
 
         Try
-            ' Nothing is written unless blnSaveState is set. ExecuteQuery drops any database error
-            ' without a message, so a missing row or failed update goes unnoticed here.
+            ' Nothing is written unless blnSaveState is set. A form with no stored row matches
+            ' nothing, so nothing is marked open for it.
             If blnSaveState = True Then
                 ' Single quotes are doubled so a form name with an apostrophe stays inside the SQL
                 ' literal.
@@ -171,10 +174,10 @@ Module modShared
 
                 ' The resting font is 20.25 pt. While the tag text is shown the font drops to 15
                 ' pt.
-                lbl.Font = New System.Drawing.Font("Ms Gothic", 20.25, Drawing.FontStyle.Regular)
+                lbl.Font = fntTagHidden
             Else
                 lbl.ForeColor = System.Drawing.Color.Blue
-                lbl.Font = New System.Drawing.Font("Ms Gothic", 15.0, Drawing.FontStyle.Regular)
+                lbl.Font = fntTagShown
             End If
 
             strHolder = lbl.Text

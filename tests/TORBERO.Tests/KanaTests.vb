@@ -25,9 +25,9 @@ Public Class KanaTests
             Assert.Equal("う", frmChoice.lblCharacter.Text)
             Assert.Equal("1", frmChoice.lblCorrect.Text)
 
-            ' Unticking the last tenth leaves nine tenths of eleven rows.
+            ' Unticking the last tenth leaves nine tenths of ten rows.
             frmChoice.chk10.Checked = False
-            Assert.Equal("99", frmChoice.lblTotal.Text)
+            Assert.Equal("90", frmChoice.lblTotal.Text)
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -40,15 +40,15 @@ Public Class KanaTests
             For Each chk As CheckBox In {frmChoice.chk2, frmChoice.chk3, frmChoice.chk4, frmChoice.chk5, frmChoice.chk6, frmChoice.chk7, frmChoice.chk8, frmChoice.chk9, frmChoice.chk10}
                 chk.Checked = False
             Next
-            Assert.Equal("11", frmChoice.lblTotal.Text)
-            For intKana As Integer = 1 To 11
+            Assert.Equal("10", frmChoice.lblTotal.Text)
+            For intKana As Integer = 1 To 10
                 Dim strAnswer As String = frmChoice.lblCharacter.Text
                 If intKana = 2 Then ClickOn(lblChoices.First(Function(l) l.Tag <> strAnswer)) : Wait(900)
                 ClickOn(lblChoices.First(Function(l) l.Tag = strAnswer))
                 Wait(450)
             Next
             Assert.Equal("restart", frmChoice.lblCharacter.Text)
-            Assert.Equal("10", frmChoice.lblCorrect.Text)
+            Assert.Equal("9", frmChoice.lblCorrect.Text)
             Assert.True(frmChoice.lblRetry.Visible)
             Assert.Equal(0, frmChoice.Controls.GetChildIndex(frmChoice.lblRetry))
 

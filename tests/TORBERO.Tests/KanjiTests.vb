@@ -78,6 +78,10 @@ Public Class KanjiTests
 
             frmReverse.ddlGrade.SelectedIndex = 1
             Assert.Equal("17", frmReverse.lblTotal.Text)
+            ' A tenth of 17 rows is one row; the ninth goes, the others stay.
+            frmReverse.chk9.Checked = False
+            Assert.Equal("16", frmReverse.lblTotal.Text)
+            frmReverse.chk9.Checked = True
             frmReverse.ddlJLPT.SelectedIndex = 2
             Assert.Equal("181", frmReverse.lblTotal.Text)
             frmReverse.chkExclude.Checked = True
@@ -86,8 +90,8 @@ Public Class KanjiTests
             For intTenth As Integer = 2 To 10
                 CType(frmReverse.Controls.Find("chk" & intTenth, True)(0), CheckBox).Checked = False
             Next
-            Assert.Equal("8", frmReverse.lblTotal.Text)
-            Assert.Equal(8, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
+            Assert.Equal("7", frmReverse.lblTotal.Text)
+            Assert.Equal(7, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
             Assert.Empty(Boxes)
         End Using
     End Sub
