@@ -28,6 +28,9 @@ Public Class frmKanaChoice
     ''' Reload.
     ''' </summary>
     Private blnLoading As Boolean = True
+    ' The prompt's two fonts, made once: 24 pt for a kana or meaning, 13 pt for "restart".
+    Private fntCharacter As New Font("MS Gothic", 24.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
+    Private fntRestart As New Font("MS Gothic", 13.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
 
     Private intCurrent As Integer
     Private intAnswer As Integer
@@ -139,12 +142,15 @@ Public Class frmKanaChoice
             hTable(intAnswer).Tag = lblCharacter.Text
             hTable(intAnswer).Text = lblCharacter.Tag
 
+            ' A set with fewer than eight distinct meanings leaves the slots past them empty.
+            Dim intMeanings As Integer = dt.DefaultView.ToTable(True, "Meaning").Rows.Count - 1
             For intLoop = 1 To 8
-                If Not intLoop = intAnswer Then
+                If Not intLoop = intAnswer AndAlso intMeanings > 0 Then
+                    intMeanings -= 1
                     Randomize()
                     blnUnique = Nothing
-                    ' Draws rows until one has a meaning that is on no label yet. If the selected
-                    ' rows hold fewer than eight distinct meanings, this loop never exits.
+                    ' Draws rows until one has a meaning that is on no label yet; intMeanings
+                    ' counts the ones still left.
                     Do
                         Randomize()
                         intRnd = CInt(Rnd() * (dt.Rows.Count - 1))
@@ -194,7 +200,7 @@ Public Class frmKanaChoice
         Next
 
         lblCharacter.BorderStyle = BorderStyle.None
-        lblCharacter.Font = New Font("MS Gothic", 24.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
+        lblCharacter.Font = fntCharacter
         lblCharacter.ForeColor = Color.Blue
 
         lblRetry.BorderStyle = BorderStyle.None
@@ -216,7 +222,7 @@ Public Class frmKanaChoice
             ' ends at the missed-row count held in lblTotal.
             If intPlace = IIf(blnRetry = Nothing, dt.Rows.Count, Convert.ToInt32(lblTotal.Text)) Then
                 ' The smaller font lets "restart" fit. The tick restores 24 pt.
-                lblCharacter.Font = New Font("MS Gothic", 13.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
+                lblCharacter.Font = fntRestart
                 lblCharacter.Text = "restart"
                 blnGuessing = True
                 Dim dRows() As DataRow = dt.Select("Incorrect = True")
@@ -238,7 +244,7 @@ Public Class frmKanaChoice
             hTable(intAnswer).backcolor = Color.White
 
             If intPlace = IIf(blnRetry = Nothing, dt.Rows.Count, Convert.ToInt32(lblTotal.Text)) Then
-                lblCharacter.Font = New Font("MS Gothic", 13.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
+                lblCharacter.Font = fntRestart
                 lblCharacter.Text = "restart"
                 blnGuessing = True
                 Dim drays As DataRow() = dt.Select("Incorrect = True")
@@ -339,7 +345,7 @@ Public Class frmKanaChoice
         blnFinished = Nothing
         blnRetry = Nothing
         lblRetry.Visible = Nothing
-        lblCharacter.Font = New Font("MS Gothic", 24.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
+        lblCharacter.Font = fntCharacter
         GetData()
         Me.Cursor = Cursors.Arrow
 

@@ -129,6 +129,8 @@ Public Class frmKanaMatch
         Next
 
         blnGameOver = False
+        blnIncorrect = False
+        blnBonus = True
         intFirst = 0
         intSecond = 0
         lblPB.Left = 0
@@ -139,7 +141,7 @@ Public Class frmKanaMatch
         Timer2.Interval = intInterval
         intLevel = 1
         lblLevel.Text = intLevel.ToString
-        intCap = 20
+        intCap = 10
 
         Timer2.Enabled = True
 
@@ -292,9 +294,9 @@ Public Class frmKanaMatch
 
         Dim intCtr As Integer
 
-        ' lblPB.Left is 0 or negative here, so this adds 200 plus the ticks used; for example,
-        ' Left = -50 adds 250.
-        intScore += (200 - lblPB.Left)
+        ' lblPB.Left is 0 or negative here, so this adds 200 less the ticks used; for example,
+        ' Left = -50 adds 150.
+        intScore += (200 + lblPB.Left)
         If blnBonus = True Then
             intScore += 50
         Else
@@ -323,7 +325,7 @@ Public Class frmKanaMatch
         ElseIf intLevel Mod 2 = 0 Then
             intInterval -= 5
         End If
-        If Timer2.Interval <= 100 Then Timer2.Interval = 100
+        If intInterval <= 100 Then intInterval = 100
         Timer2.Interval = intInterval
 
         ' Keeps the largest drawn index, intCap - 1, inside dt's rows.

@@ -82,7 +82,9 @@ Public Class frmKanaPrint
                 If Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then 'is there a picture?
                     bytKana = CType(dt.Rows(intPlace).Item("Picture"), Byte())
                     bmpKana = New System.IO.MemoryStream(bytKana)
-                    e.Graphics.DrawImage(System.Drawing.Bitmap.FromStream(bmpKana), intX + 10, intTextY + 2, 45, 45)
+                    Using imgKana As Image = System.Drawing.Bitmap.FromStream(bmpKana)
+                        e.Graphics.DrawImage(imgKana, intX + 10, intTextY + 2, 45, 45)
+                    End Using
                     bytKana = Nothing
                 End If
                 ' Boxes start at x=130; ten boxes on a 60 pitch end at 670+55=725.
@@ -94,15 +96,17 @@ Public Class frmKanaPrint
                     intWidth = intX + intGapX
                     intHeight = intTextY
                     dblTop = CSng(dblTop - 0.05)
-                    ' Element [3][3] scales the alpha channel; the setup matrix has it at 0.
+                    ' Element [3][3] scales the alpha channel; the setup matrix has it at 0. A row
+                    ' with no picture gets no guide.
                     colorMatrixElements(3)(3) = dblTop
-                    If dblTop > 0 AndAlso chkKana.Checked = True Then
+                    If dblTop > 0 AndAlso chkKana.Checked = True AndAlso Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then
                         cm = New ColorMatrix(colorMatrixElements)
                         imgAttributes.SetColorMatrix(cm, ColorMatrixFlag.Default, ColorAdjustType.Bitmap)
                         imgAttributes.SetWrapMode(WrapMode.Clamp)
 
                         bmp = New Bitmap(bmpKana)
                         e.Graphics.DrawImage(bmp, New Rectangle(intWidth, intHeight, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, imgAttributes)
+                        bmp.Dispose()
                     End If
 
                     ' Each 55-wide box is shown only by 8-long ticks at its four corners.
@@ -138,6 +142,7 @@ Public Class frmKanaPrint
             penGrey.Dispose()
             bshBrush.Dispose()
             fntArial.Dispose()
+            imgAttributes.Dispose()
         End Try
     End Sub
 
@@ -158,6 +163,7 @@ Public Class frmKanaPrint
 
     Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         intPlace = 0
+        intMax = dt.Rows.Count - 1
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             Select Case PrintDocument1.PrinterSettings.PrintRange
                 Case PrintRange.AllPages
@@ -166,12 +172,19 @@ Public Class frmKanaPrint
                     ' Pages map to rows at 16 per page: pages 2 to 3 give rows 16 through 47.
                     intPlace = 16 * (PrintDocument1.PrinterSettings.FromPage - 1)
                     intMax = 16 * PrintDocument1.PrinterSettings.ToPage - 1
+                Case PrintRange.CurrentPage
+                    ' The current page is the one the preview shows.
+                    intPlace = 16 * intPage
+                    intMax = intPlace + 15
             End Select
             If PrintDocument1.PrinterSettings.FromPage > PrintDocument1.PrinterSettings.ToPage Then
                 MsgBox("From page must be less than or equal to the to page")
                 Exit Sub
             ElseIf PrintDocument1.PrinterSettings.FromPage > 3 Then
                 MsgBox("From page must be less than or equal 3")
+                Exit Sub
+            ElseIf PrintDocument1.PrinterSettings.PrintRange = PrintRange.SomePages AndAlso PrintDocument1.PrinterSettings.FromPage < 1 Then
+                MsgBox("From page must be at least 1")
                 Exit Sub
             End If
             ' Three pages of 16 rows cover at most 48 rows, matching the three-page preview cycle.
@@ -189,8 +202,10 @@ Public Class frmKanaPrint
     End Sub
 
     Private Sub chkKana_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKana.CheckedChanged
-        ' The preview re-renders from the first page, so the row position must restart at 0.
+        ' The preview re-renders from the first page, so the row position must restart at 0 and
+        ' run to the last row. The designer checks the box before Load has read dt.
         intPlace = 0
+        If dt IsNot Nothing Then intMax = dt.Rows.Count - 1
         pvcKanaSheet.InvalidatePreview()
     End Sub
 

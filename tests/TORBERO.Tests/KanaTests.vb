@@ -28,6 +28,14 @@ Public Class KanaTests
             ' Unticking the last tenth leaves nine tenths of ten rows.
             frmChoice.chk10.Checked = False
             Assert.Equal("90", frmChoice.lblTotal.Text)
+
+            ' A set of seven meanings fills seven choices and leaves the eighth empty.
+            ExecuteQuery("Update Kana Set Meaning = 'ka' Where Hiragana In ('き', 'く', 'け')")
+            For Each chk As CheckBox In {frmChoice.chk2, frmChoice.chk3, frmChoice.chk4, frmChoice.chk5, frmChoice.chk6, frmChoice.chk7, frmChoice.chk8, frmChoice.chk9}
+                chk.Checked = False
+            Next
+            ExecuteQuery("Update Kana Set Meaning = Case Hiragana When 'き' Then 'ki' When 'く' Then 'ku' Else 'ke' End Where Hiragana In ('き', 'く', 'け')")
+            Assert.Equal(7, lblChoices.Select(Function(l) l.Text).Where(Function(t) t <> String.Empty).Distinct.Count)
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -99,18 +107,18 @@ Public Class KanaMatchTests
             Assert.Equal(Color.White, lblOther.BackColor)
 
             ' After the miss: the next pair scores nothing, the others 10 each, and no bonus; the
-            ' bar's ticks while the board is cleared (about three seconds) add to the time bonus.
+            ' bar's ticks while the board is cleared (about three seconds) come off the time bonus.
             Dim intLeft As Integer = frmMatch.lblPB.Left
             ClearBoard(frmMatch)
             Assert.Equal("2", frmMatch.lblLevel.Text)
-            Assert.InRange(CInt(frmMatch.lblScore.Text), 90 + 200 - intLeft, 90 + 205 - intLeft)
+            Assert.InRange(CInt(frmMatch.lblScore.Text), 90 + 195 + intLeft, 90 + 200 + intLeft)
             Dim intScore As Integer = CInt(frmMatch.lblScore.Text)
             Assert.All(Tiles(frmMatch), Sub(l) Assert.NotEqual(String.Empty, l.Text))
 
             intLeft = frmMatch.lblPB.Left
             ClearBoard(frmMatch)
             Assert.Equal("3", frmMatch.lblLevel.Text)
-            Assert.InRange(CInt(frmMatch.lblScore.Text) - intScore, 100 + 50 + 200 - intLeft, 100 + 50 + 205 - intLeft)
+            Assert.InRange(CInt(frmMatch.lblScore.Text) - intScore, 100 + 50 + 195 + intLeft, 100 + 50 + 200 + intLeft)
             intScore = CInt(frmMatch.lblScore.Text)
 
             Dim strShown As String = Nothing
@@ -191,8 +199,15 @@ Public Class KanaReadAndPrintTests
 
     <Fact>
     Public Sub KanaPracticeSheetsPrintTheChosenPagesAndRefuseOthers()
+        ' A kana with no picture gets no faded guide, and the rows after it still print.
+        ExecuteQuery("Update Kana Set KatakanaStrokeOrder = Null Where Katakana = 'ア'")
         Using frm As frmMain = OpenMain()
             Dim frmPrint As frmKanaPrint = Click(frm, "Kana Practice Sheets: Katakana")
+            frmPrint.chkKana.Checked = False
+            frmPrint.chkKana.Checked = True
+            Wait(500)
+            ExecuteQuery("Update Kana Set KatakanaStrokeOrder = HiraganaStrokeOrder Where Katakana = 'ア'")
+            Assert.Empty(Boxes)
             Dim lstKana As New List(Of String)
             AddHandler frmPrint.PrintDocument1.PrintPage, Sub(s, e) lstKana.Add(e.PageSettings.PrinterSettings.PrinterName)
             PressButton(frmPrint, ">")
