@@ -73,7 +73,7 @@ Public Class frmKanjiRead
         dtVariations = GetDataTable(strSQL, False, True, True, True, True, True, True, True, True, True, True)
 
         ' Only five labels are keyed 1 to 5, so at most five variations can be shown.
-        For i = 0 To dtVariations.Rows.Count - 1
+        For i = 0 To Math.Min(dtVariations.Rows.Count, htMeanings.Count) - 1
             ' The reading is kept in Tag and stays hidden until ShowRomaji copies it over the
             ' meaning.
             htMeanings.Item(i + 1).Tag = "- " & dtVariations.Rows(i).Item("Romaji")

@@ -183,6 +183,7 @@ Public Class frmKanjiReverse
                 ' In retry mode the pending list is rebuilt from the flags on each call. The first
                 ' entry is the item on screen, so the second one is prefetched.
                 DR = dt.Select("Include = True And Incorrect = False")
+                intCurrent = CInt(DR(0).Item("RowID"))
 
                 If intPlace = -1 Then
                     intFirst = CInt(DR(0).Item("RowID"))
@@ -192,8 +193,6 @@ Public Class frmKanjiReverse
                 Else
                     Exit Sub
                 End If
-
-                intCurrent = intFirst
 
 
                 DR = Nothing
@@ -226,7 +225,8 @@ Public Class frmKanjiReverse
 
                 ' Candidates share a group with the answer and have from 2 fewer to 6 more
                 ' strokes. For example, 10 strokes gives 8 to 16.
-                sql = {"SELECT Top 30 KanjiGroups.Kanji as ID FROM KanjiGroups " &
+                ' A kanji that shares several groups with the answer is listed once.
+                sql = {"SELECT Distinct Top 30 KanjiGroups.Kanji as ID, StrokeCount FROM KanjiGroups " &
                 "WHERE KanjiGroups.GroupID In (" & _
                 "SELECT Distinct KanjiGroups.GroupID FROM KanjiGroups " & _
                 "WHERE KanjiGroups.Kanji = '" & Replace(strNext(1), "'", "''") & "') And StrokeCount >= " & leftStrokes & _
@@ -235,16 +235,17 @@ Public Class frmKanjiReverse
                 dtIDs = modDB.GetDataTable(String.Concat(sql), False, True, True, True, True, True, True, True, True, True, True)
 
                 ' Fewer than 13 related candidates are topped up with random rows from the current
-                ' set.
+                ' set, as far as it has IDs that are not listed yet.
                 If dtIDs.Rows.Count < 13 Then
 
                     DR = dt.Select("Random <= 26")
+                    Dim intFree As Integer = DR.Count(Function(r) dtIDs.Select("ID = '" & r.Item("ID") & "'").Length = 0)
 
                     ' A duplicate draw adds 1 to i, which cancels the Step -1, so that pass is
                     ' repeated until a new ID is added.
-                    For i As Integer = 13 - dtIDs.Rows.Count To 0 Step -1
+                    For i As Integer = Math.Min(13 - dtIDs.Rows.Count, intFree - 1) To 0 Step -1
 
-                        intnewKanji = CInt(Rnd() * (DR.Length - 2)) + 1
+                        intnewKanji = CInt(Rnd() * (DR.Length - 1))
                         replacementFound = dtIDs.Select("ID = '" & DR(intnewKanji).Item("ID") & "'")
 
                         If replacementFound.Length > 0 Then
@@ -337,10 +338,10 @@ Public Class frmKanjiReverse
                 End If
             Next
 
-            blnPrefetching = False
-
         Catch ex As Exception
             MsgBox("Error in PrefetchKanji: " & ex.Message)
+        Finally
+            blnPrefetching = False
         End Try
 
     End Sub

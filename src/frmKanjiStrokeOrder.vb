@@ -134,7 +134,8 @@ Partial Public Class frmKanjiStrokeOrder
     End Sub
 
     Private Sub cboKanji_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboKanji.SelectedIndexChanged
-        If blnLoading Then
+        ' Enter on text that matches no ID leaves nothing selected, and nothing to show.
+        If blnLoading OrElse cboKanji.SelectedIndex = -1 Then
             Exit Sub
         End If
         intPlace = cboKanji.SelectedIndex
@@ -182,28 +183,32 @@ Partial Public Class frmKanjiStrokeOrder
                 Dim data() As Byte = dtData.Rows(intRow)("Picture")
                 ms = New MemoryStream(data)
 
-                'Brief info
-                strField = IIf(IsDBNull(dtBrief.Rows(0)("Meaning")), String.Empty, dtBrief.Rows(0)("Meaning"))
-                ' These lines start at 863 and step 13, which places them below the bottom of the
-                ' grid at 765.
-                DrawPrintString(e.Graphics, "Meaning: " & strField, Font, brush, 0, 863)
-                strField = IIf(IsDBNull(dtBrief.Rows(0)("On")), String.Empty, dtBrief.Rows(0)("On"))
-                DrawPrintString(e.Graphics, "On: " & strField, Font, brush, 0, 876)
-                strField = IIf(IsDBNull(dtBrief.Rows(0)("Kun")), String.Empty, dtBrief.Rows(0)("Kun"))
-                DrawPrintString(e.Graphics, "Kun: " & strField, Font, brush, 0, 889)
-                strField = IIf(IsDBNull(dtBrief.Rows(0)("Nanori")), String.Empty, dtBrief.Rows(0)("Nanori"))
-                DrawPrintString(e.Graphics, "Nanori: " & strField, Font, brush, 0, 902)
+                'Brief info, for an ID that the Kanji table holds
+                If dtBrief.Rows.Count > 0 Then
+                    strField = IIf(IsDBNull(dtBrief.Rows(0)("Meaning")), String.Empty, dtBrief.Rows(0)("Meaning"))
+                    ' These lines start at 863 and step 13, which places them below the bottom of the
+                    ' grid at 765.
+                    DrawPrintString(e.Graphics, "Meaning: " & strField, Font, brush, 0, 863)
+                    strField = IIf(IsDBNull(dtBrief.Rows(0)("On")), String.Empty, dtBrief.Rows(0)("On"))
+                    DrawPrintString(e.Graphics, "On: " & strField, Font, brush, 0, 876)
+                    strField = IIf(IsDBNull(dtBrief.Rows(0)("Kun")), String.Empty, dtBrief.Rows(0)("Kun"))
+                    DrawPrintString(e.Graphics, "Kun: " & strField, Font, brush, 0, 889)
+                    strField = IIf(IsDBNull(dtBrief.Rows(0)("Nanori")), String.Empty, dtBrief.Rows(0)("Nanori"))
+                    DrawPrintString(e.Graphics, "Nanori: " & strField, Font, brush, 0, 902)
+                End If
 
                 Dim intWSpace As Integer = 160
                 Dim intHSpace As Integer = 0
                 For intRow = 0 To dtData.Rows.Count - 1
                     If intRow = 0 Then
                         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-                        e.Graphics.DrawImage(System.Drawing.Image.FromStream(ms), 0, 0, 150, 150)
+                        Using imgLarge As Image = System.Drawing.Image.FromStream(ms)
+                            e.Graphics.DrawImage(imgLarge, 0, 0, 150, 150)
+                        End Using
                         intHSpace = 0
                         ' This frame is one unit larger than the first small box on every side,
                         ' like PictureBox1 behind picStroke1 on screen.
-                        e.Graphics.DrawRectangle(New Pen(Color.Gray), New Rectangle(159, 0, 52, 52))
+                        e.Graphics.DrawRectangle(penCross, New Rectangle(159, 0, 52, 52))
                     Else
                         Dim rec As New RectangleF(intWSpace, intHSpace, 50, 50)
                         ' Print row n is paired with box n because the on-screen query drops the
@@ -264,6 +269,7 @@ Partial Public Class frmKanjiStrokeOrder
             If Not dtBrief Is Nothing Then dtBrief.Dispose()
             penCross.Dispose()
             brush.Dispose()
+            Font.Dispose()
             ms = Nothing
             ' The sheet is always a single page.
             e.HasMorePages = False

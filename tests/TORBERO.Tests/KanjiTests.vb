@@ -33,6 +33,14 @@ Public Class KanjiTests
             frmRead.txtInput.Text = "hi"
             TypeKey(frmRead.txtInput, ChrW(13))
             Assert.Equal(Color.YellowGreen, frmRead.txtInput.BackColor)
+
+            ' Seven meanings: the five labels show the first five.
+            ExecuteQuery("Insert Into EntriesMeanings (EntryID, MeaningID) Select 17, MeaningID From Meanings Where MeaningID <= 5")
+            Do
+                ClickOn(frmRead.lblForward)
+            Loop Until frmRead.lblKanji.Text = "日"
+            ExecuteQuery("Delete From EntriesMeanings Where EntryID = 17 And MeaningID <= 5")
+            Assert.All(lblMeanings, Sub(l) Assert.StartsWith("- ", l.Text))
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -65,15 +73,54 @@ Public Class KanjiTests
     End Sub
 
     <Fact>
+    Public Sub KanjiReverseRetryMarksTheKanjiOnScreen()
+        Using frm As frmMain = OpenMain()
+            Dim frmReverse As frmKanjiReverse = Click(frm, "Kanji Reverse: by Meaning")
+            For intTenth As Integer = 2 To 10
+                CType(frmReverse.Controls.Find("chk" & intTenth, True)(0), CheckBox).Checked = False
+            Next
+            Dim actAnswer As Action(Of Boolean) = Sub(blnMiss)
+                                                      Dim strAnswer As String = frmReverse.lblMeaning.Tag
+                                                      If blnMiss Then ClickOn(Choices(frmReverse).First(Function(l) l.Enabled AndAlso l.Text <> strAnswer)) : Wait(850)
+                                                      ClickOn(Choices(frmReverse).First(Function(l) l.Text = strAnswer))
+                                                      Wait(450)
+                                                  End Sub
+            For intKanji As Integer = 1 To 8
+                actAnswer(intKanji <= 2)
+            Next
+            Assert.Equal("Restart", frmReverse.lblMeaning.Text)
+
+            ' The first of the two is missed again in the retry, so the next retry asks it alone.
+            ClickOn(frmReverse.lblRetry)
+            Wait(400)
+            Dim strFirst As String = frmReverse.lblMeaning.Text
+            actAnswer(True)
+            actAnswer(False)
+            Assert.Equal("Restart", frmReverse.lblMeaning.Text)
+            ClickOn(frmReverse.lblRetry)
+            Wait(400)
+            Assert.Equal("1", frmReverse.lblTotal.Text)
+            Assert.Equal(strFirst, frmReverse.lblMeaning.Text)
+            Assert.Empty(Boxes)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KanjiReverseTakesItsSetFromGradeOrJlptAndChallengingChoicesFromTheAnswersGroup()
         Using frm As frmMain = OpenMain()
             Dim frmReverse As frmKanjiReverse = Click(frm, "Kanji Reverse: by Meaning")
             Assert.Equal("one", frmReverse.lblMeaning.Text)
             Assert.Equal("80", frmReverse.lblTotal.Text)
 
+            ' 一 in 29 more groups of its own still gives twelve different choices.
+            For intGroup As Integer = 901 To 929
+                ExecuteQuery("Insert Into KanjiGroups (GroupID, Kanji, StrokeCount) Values (" & intGroup & ", '一', 1)")
+            Next
             frmReverse.cboDifficulty.SelectedIndex = 1
+            ExecuteQuery("Delete From KanjiGroups Where GroupID > 900")
             Assert.Equal("one", frmReverse.lblMeaning.Text)
             Assert.All(Choices(frmReverse), Sub(l) Assert.Contains(l.Text, "一二三四五六七八九十百千円"))
+            Assert.Equal(12, Choices(frmReverse).Select(Function(l) l.Text).Distinct.Count)
             frmReverse.cboDifficulty.SelectedIndex = 0
 
             frmReverse.ddlGrade.SelectedIndex = 1
@@ -92,6 +139,13 @@ Public Class KanjiTests
             Next
             Assert.Equal("7", frmReverse.lblTotal.Text)
             Assert.Equal(7, Choices(frmReverse).Where(Function(l) l.Enabled).Count)
+
+            ' Challenging mode tops a small set up as far as it goes: seven kanji, then one.
+            frmReverse.cboDifficulty.SelectedIndex = 1
+            Assert.InRange(Choices(frmReverse).Where(Function(l) l.Enabled).Count, 7, 12)
+            frmReverse.ddlGrade.SelectedIndex = 1
+            Assert.Equal("1", frmReverse.lblTotal.Text)
+            Assert.Contains(CStr(frmReverse.lblMeaning.Tag), Choices(frmReverse).Where(Function(l) l.Enabled).Select(Function(l) l.Text))
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -147,6 +201,15 @@ Public Class KanjiTests
             PressButton(frmStrokes, "Print Practice Sheet")
             Wait(300)
             Assert.Equal(1, intPages)
+            ' An ID with stroke pictures and no Kanji row prints its pictures.
+            ExecuteQuery("Insert Into StrokeOrder (ID, Stroke, Picture) Select 'ノ', Stroke, Picture From StrokeOrder Where ID = '山'")
+            frmStrokes.strID = "ノ"
+            OnDialog = Sub(f) PressButton(f, "OK")
+            PressButton(frmStrokes, "Print Practice Sheet")
+            Wait(300)
+            ExecuteQuery("Delete From StrokeOrder Where ID = 'ノ'")
+            Assert.Equal(2, intPages)
+            Assert.Empty(Boxes)
 
             PressButton(frmStrokes, "View Rules")
             Assert.IsType(Of frmKanjiStrokeOrderRules)(frm.ActiveMdiChild)
