@@ -210,63 +210,63 @@ Public Class KanjiPronunciation
         ' Opened in append mode, and the file is created if it is missing. Every entry adds a line
         ' that starts with its ID and both strings.
         Dim writer As New StreamWriter(Application.StartupPath & "\Kanji.doc", True)
-        writer.Write(lngEntryID.ToString & ": " & strKanji & "(" & strKana & ")  ")
+        Try
+            writer.Write(lngEntryID.ToString & ": " & strKanji & "(" & strKana & ")  ")
 
-        If CheckBox1.Checked = True Then
-            For intCounter As Integer = 1 To 15
-                htKana(intCounter).text = String.Empty
-                htKanji(intCounter).text = String.Empty
-                htStatus(intCounter).text = String.Empty
+            If CheckBox1.Checked = True Then
+                For intCounter As Integer = 1 To 15
+                    htKana(intCounter).text = String.Empty
+                    htKanji(intCounter).text = String.Empty
+                    htStatus(intCounter).text = String.Empty
+                Next
+
+                For intCounter As Integer = 1 To 5
+                    htResults(intCounter).text = String.Empty
+                Next
+            End If
+
+            For intCounterKana As Integer = 1 To strKana.Length Step 1
+                udtKanaSection(intCounterKana).Character = Mid(strKana, intCounterKana, 1)
+                drows = dtKana.Select("Hiragana = '" & udtKanaSection(intCounterKana).Character & "' Or Katakana = '" & udtKanaSection(intCounterKana).Character & "'")
+
+                If drows.Length > 0 Then
+                    udtKanaSection(intCounterKana).Hiragana = CStr(drows(0)("Hiragana"))
+                    udtKanaSection(intCounterKana).Katakana = CStr(drows(0)("Katakana"))
+
+                    udtKanaSection(intCounterKana).IsKanaCharacter = True
+                End If
+
+                ' The debug view has 15 positions and 5 results; a longer entry shows only those.
+                If CheckBox1.Checked = True AndAlso intCounterKana <= htKana.Count Then
+                    htKana(intCounterKana).text = udtKanaSection(intCounterKana).Character
+                End If
+
             Next
 
-            For intCounter As Integer = 1 To 5
-                htResults(intCounter).text = String.Empty
+
+            ' Marks which characters of the written form are themselves kana. These must match a kana
+            ' position exactly, while other characters claim one.
+            For intCounterKanji As Integer = 1 To strKanji.Length Step 1
+                udtKanjiSection2(intCounterKanji).Character = Mid(strKanji, intCounterKanji, 1)
+                drows = dtKana.Select("Hiragana = '" & udtKanjiSection2(intCounterKanji).Character & "' Or Katakana = '" & udtKanjiSection2(intCounterKanji).Character & "'")
+
+                If drows.Length > 0 Then
+                    udtKanjiSection2(intCounterKanji).IsKanaCharacter = True
+                End If
+
             Next
-        End If
 
-        For intCounterKana As Integer = 1 To strKana.Length Step 1
-            udtKanaSection(intCounterKana).Character = Mid(strKana, intCounterKana, 1)
-            drows = dtKana.Select("Hiragana = '" & udtKanaSection(intCounterKana).Character & "' Or Katakana = '" & udtKanaSection(intCounterKana).Character & "'")
+            If CheckBox1.Checked = True Then
+                For intCounter As Integer = 1 To Math.Min(strKanji.Length, htKanji.Count)
 
-            If drows.Length > 0 Then
-                udtKanaSection(intCounterKana).Hiragana = CStr(drows(0)("Hiragana"))
-                udtKanaSection(intCounterKana).Katakana = CStr(drows(0)("Katakana"))
+                    htKanji(intCounter).text = Mid(strKanji, intCounter, 1)
 
-                udtKanaSection(intCounterKana).IsKanaCharacter = True
+                Next
             End If
 
             If CheckBox1.Checked = True Then
-                htKana(intCounterKana).text = udtKanaSection(intCounterKana).Character
+                Application.DoEvents()
             End If
-
-        Next
-
-
-        ' Marks which characters of the written form are themselves kana. These must match a kana
-        ' position exactly, while other characters claim one.
-        For intCounterKanji As Integer = 1 To strKanji.Length Step 1
-            udtKanjiSection2(intCounterKanji).Character = Mid(strKanji, intCounterKanji, 1)
-            drows = dtKana.Select("Hiragana = '" & udtKanjiSection2(intCounterKanji).Character & "' Or Katakana = '" & udtKanjiSection2(intCounterKanji).Character & "'")
-
-            If drows.Length > 0 Then
-                udtKanjiSection2(intCounterKanji).IsKanaCharacter = True
-            End If
-
-        Next
-
-        If CheckBox1.Checked = True Then
-            For intCounter As Integer = 1 To strKanji.Length
-
-                htKanji(intCounter).text = Mid(strKanji, intCounter, 1)
-
-            Next
-        End If
-
-        If CheckBox1.Checked = True Then
-            Application.DoEvents()
-        End If
-
-        Try
 
             For intCounterKanji As Integer = 1 To strKanji.Length Step 1
                 strKanjiCharacter = Mid(strKanji, intCounterKanji, 1)
@@ -292,7 +292,7 @@ Public Class KanjiPronunciation
                             Next
                             udtKanaSection(intCounterKana).Kanji = String.Empty
 
-                            If CheckBox1.Checked = True Then
+                            If CheckBox1.Checked = True AndAlso intCounterKana <= htStatus.Count Then
                                 htStatus(intCounterKana).text = "ka"
                                 Debug.WriteLine("Kana character: " & udtKanaSection(intCounterKana).Character)
                                 Debug.WriteLine("IsKanji: " & udtKanaSection(intCounterKana).IsKanji)
@@ -315,7 +315,7 @@ Public Class KanjiPronunciation
                                 udtKanaSection(counter).Taken = True
                             Next
 
-                            If CheckBox1.Checked = True Then
+                            If CheckBox1.Checked = True AndAlso intCounterKana <= htStatus.Count Then
                                 htStatus(intCounterKana).text = "kj"
                                 Debug.WriteLine(udtKanaSection(intCounterKana).Character)
                                 Debug.WriteLine("IsKanji: " & udtKanaSection(intCounterKana).IsKanji)
@@ -356,7 +356,7 @@ Public Class KanjiPronunciation
                             Debug.WriteLine(strSQL)
                         End Try
 
-                        writer.Close()
+                        writer.Write(ControlChars.NewLine)
                         Exit Sub
                     End If
                 End If
@@ -373,7 +373,7 @@ Public Class KanjiPronunciation
                 If udtKanaSection(intCounterKana).IsKana = True Or _
                     (udtKanaSection(intCounterKana).Kanji <> strKanjiPrevious And strKanjiPrevious <> String.Empty) Then
                     If strKanji <> String.Empty And strKanjiPrevious <> String.Empty Then
-                        If CheckBox1.Checked = True Then
+                        If CheckBox1.Checked = True AndAlso intResults <= htResults.Count Then
                             htResults(intResults).text = strKanjiPrevious & ": " & strKanji
                         End If
                         ' Single quotes are doubled so the values stay inside the SQL string
@@ -415,7 +415,7 @@ Public Class KanjiPronunciation
             Next
             ' The last reading has no following position to trigger it, so it is saved here.
             If strKanji <> String.Empty And strKanjiPrevious <> String.Empty Then
-                If CheckBox1.Checked = True Then
+                If CheckBox1.Checked = True AndAlso intResults <= htResults.Count Then
                     htResults(intResults).text = strKanjiPrevious & ": " & strKanji
                 End If
 
@@ -439,6 +439,8 @@ Public Class KanjiPronunciation
             Application.DoEvents()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            writer.Close()
         End Try
     End Sub
 

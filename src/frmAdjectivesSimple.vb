@@ -22,9 +22,10 @@ Public Class frmAdjectivesSimple
         lblMeaning.Text = dr.Item("Meaning")
 
         If (optKanji.Checked) Then
-            ' Drops the final character, the い of the dictionary form. An empty Kanji value makes
-            ' Remove throw. For 高い this leaves 高, so Negative shows 高くない.
-            strVerbName = dr.Item("Kanji").ToString().Remove(dr.Item("Kanji").ToString.Length - 1, 1)
+            ' Drops the final character, the い of the dictionary form, which is written in kana
+            ' where there is no kanji. For 高い this leaves 高, so Negative shows 高くない.
+            strVerbName = IIf(dr.Item("Kanji").ToString = String.Empty, dr.Item("Kana"), dr.Item("Kanji")).ToString
+            strVerbName = strVerbName.Remove(strVerbName.Length - 1, 1)
         Else
             ' Only the final "i" is dropped: "takai" becomes "taka", then "takakunai".
             strVerbName = dr.Item("Romaji").ToString().Remove(dr.Item("Romaji").ToString.Length - 1, 1)

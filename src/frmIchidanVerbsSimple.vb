@@ -25,9 +25,10 @@ Public Class frmIchidanVerbsSimple
 
             If optKanji.Checked = True Then
                 ' Drops the final kana so endings can be appended, e.g. "来る" becomes "来" and then
-                ' "来ない". Romaji forms are fixed strings because the romaji stem changes between
-                ' forms.
-                strVerb = dr.Item("Kanji").ToString.Remove(dr.Item("Kanji").ToString.Length - 1, 1)
+                ' "来ない"; a verb with no kanji is written in kana. Romaji forms are fixed strings
+                ' because the romaji stem changes between forms.
+                strVerb = IIf(dr.Item("Kanji").ToString = String.Empty, dr.Item("Kana"), dr.Item("Kanji")).ToString
+                strVerb = strVerb.Remove(strVerb.Length - 1, 1)
             End If
 
             txtNegative.Text = IIf(optKanji.Checked = True, strVerb & "ない", "konai")
@@ -61,7 +62,8 @@ Public Class frmIchidanVerbsSimple
             lblMeaning.Text = dr.Item("Meaning")
 
             If optKanji.Checked = True Then
-                strVerb = dr.Item("Kanji").ToString.Remove(dr.Item("Kanji").ToString.Length - 1, 1)
+                strVerb = IIf(dr.Item("Kanji").ToString = String.Empty, dr.Item("Kana"), dr.Item("Kanji")).ToString
+                strVerb = strVerb.Remove(strVerb.Length - 1, 1)
             Else
                 ' Drops the final two romaji letters, e.g. "taberu" becomes "tabe" and then
                 ' "tabenai"; a romaji value shorter than two characters throws here.

@@ -33,7 +33,7 @@ Public Class frmVersionCheck
             str = New String(read, 0, count)
             response.Close()
         Catch ex As Exception
-            lblResult.Text = "Error connecting to server."
+            ' str stays Nothing, which Timer1_Tick reports on the form's own thread.
         End Try
     End Sub
 
@@ -56,6 +56,7 @@ Public Class frmVersionCheck
             Application.DoEvents()
             ' str stays Nothing when any step before its assignment threw.
             If str Is Nothing Then
+                lblResult.Text = "Error connecting to server."
                 MsgBox("Error connecting to server.  Please try again later.")
                 Exit Sub
             End If
@@ -80,7 +81,8 @@ Public Class frmVersionCheck
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        If job.ThreadState = System.Threading.ThreadState.Running Then
+        ' A request still waiting on the network is stopped too.
+        If job.IsAlive Then
             job.Abort()
         End If
         Me.Close()

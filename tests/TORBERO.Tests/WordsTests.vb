@@ -174,6 +174,17 @@ Public Class ConjugationTests
             Assert.Equal("大きくない 大きかった", frmAdjectives.txtNegative.Text & " " & frmAdjectives.txtPast.Text)
             frmAdjectives.optRomaji.Checked = True
             Assert.Equal("ookikunai ookikatta", frmAdjectives.txtNegative.Text & " " & frmAdjectives.txtPast.Text)
+
+            ' An adjective with no kanji is conjugated from its kana.
+            ExecuteQuery("Insert Into Entries (EntryID, Romaji, Kana, Kanji, GradeIndex) Values (900, 'yasui', 'やすい', '', -1)")
+            ExecuteQuery("Insert Into EntriesMeanings (EntryID, MeaningID) Values (900, 1)")
+            ExecuteQuery("Insert Into EntryTypes (EntryID, TypeID) Values (900, 4)")
+            frmAdjectives = Click(frm, "Adjective conjugation")
+            frmAdjectives.lstAdjectives.SelectedIndex = frmAdjectives.lstAdjectives.FindStringExact("yasui")
+            ExecuteQuery("Delete From Entries Where EntryID = 900")
+            ExecuteQuery("Delete From EntriesMeanings Where EntryID = 900")
+            ExecuteQuery("Delete From EntryTypes Where EntryID = 900")
+            Assert.Equal("やすくない やすかった", frmAdjectives.txtNegative.Text & " " & frmAdjectives.txtPast.Text)
             Assert.Empty(Boxes)
         End Using
     End Sub
@@ -202,7 +213,19 @@ Public Class ToolTests
             Assert.Equal("手て 日ひ 木き 火ひ 目め", GetValueString("Select group_concat(KanjiID || Pronunciation, ' ') From (Select * From KanjiPronunciation Order By KanjiID)"))
             Assert.Equal(5, GetValue("Select Count(*) From Entries Where Processed = True"))
             Assert.Contains("13: 手(て)    手: て", IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Kanji.doc")))
-            Assert.Equal({"done", "done", "done", "done"}, Boxes)
+
+            ' Six readings, then sixteen characters: the debug view shows what it has room for.
+            ExecuteQuery("Insert Into Entries (EntryID, Romaji, Kana, Kanji, ContainsKanji) Values (901, 'x', 'いにさしごろ', '一二三四五六', True)")
+            ExecuteQuery("Insert Into Entries (EntryID, Romaji, Kana, Kanji, ContainsKanji) Values (902, 'y', 'いにさしごろなはくじひせえにげか', '一二三四五六七八九十百千円日月火', True)")
+            For Each strLength As String In {"6", "16"}
+                frmTool.txtLength.Text = strLength
+                PressButton(frmTool, "v")
+            Next
+            ExecuteQuery("Delete From Entries Where EntryID > 900")
+            Assert.Equal("五: ご", frmTool.lblResult5.Text)
+            Assert.Equal({6, 16}, {GetValue("Select Count(*) From KanjiPronunciation Where EntryID = 901"), GetValue("Select Count(*) From KanjiPronunciation Where EntryID = 902")})
+            Assert.Contains("902: 一二三四五六七八九十百千円日月火(いにさしごろなはくじひせえにげか)    一: い", IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Kanji.doc")))
+            Assert.Equal({"done", "done", "done", "done", "done", "done"}, Boxes)
         End Using
     End Sub
 
