@@ -435,7 +435,6 @@ Public Class KanjiPronunciation
 
             End If
             writer.Write(ControlChars.NewLine)
-            writer.Close()
             Application.DoEvents()
         Catch ex As Exception
             MsgBox(ex.Message)
