@@ -3,10 +3,10 @@ Option Explicit On
 Module modDB
 
     ''' <summary>
-    ''' Queries the DB for the desireded value
+    ''' Queries the DB for the desired value
     ''' </summary>
     Public Function GetValue(ByVal strSQL As String) As Integer
-        Dim iiValue As Integer
+        Dim intValue As Integer
         ' Every call opens its own connection to Japanese.mdb in the startup folder and closes it
         ' in Finally.
         Dim dbConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Japanese.mdb")
@@ -18,9 +18,9 @@ Module modDB
             dbComm.Connection = dbConn
             ' A query that returns no row gives 0. A value that cannot convert to Integer throws,
             ' is reported, and the function then returns 0.
-            iiValue = dbComm.ExecuteScalar
+            intValue = dbComm.ExecuteScalar
 
-            Return iiValue
+            Return intValue
         Catch ex As Exception
             ReportError("modDB.GetValue", ex)
         Finally
@@ -85,7 +85,7 @@ Module modDB
         Dim dbAdap As New System.Data.OleDb.OleDbDataAdapter
         Dim dc As DataColumn
         Dim dt As DataTable
-        Dim hiiLoops As Integer
+        Dim intTenth As Integer
         Dim intLoops As Integer
         Dim intTemp As Integer
         Dim i As Integer
@@ -154,74 +154,74 @@ Module modDB
             If intTemp <> 0 Then
                 ' Each of the first nine tenths holds Count \ 10 rows and the tenth takes the rest;
                 ' for example, 47 rows give 4 rows per tenth and 11 in the last.
-                hiiLoops = dt.Rows.Count \ 10
+                intTenth = dt.Rows.Count \ 10
                 If bln10 = False Then
-                    For i = 0 To hiiLoops - 1
+                    For i = 0 To intTenth - 1
                         ' Only removes rows while any remain past the ninth tenth.
-                        If dt.Rows.Count > hiiLoops * 9 Then
-                            dt.Rows.RemoveAt(hiiLoops * 9)
+                        If dt.Rows.Count > intTenth * 9 Then
+                            dt.Rows.RemoveAt(intTenth * 9)
                         End If
                     Next
 
-                    For i = hiiLoops * 9 To dt.Rows.Count - 1
-                        dt.Rows.RemoveAt(hiiLoops * 9)
+                    For i = intTenth * 9 To dt.Rows.Count - 1
+                        dt.Rows.RemoveAt(intTenth * 9)
                     Next
                 End If
 
                 ' Tenths are removed from the last to the first. Removing a later tenth never
-                ' shifts an earlier one, so hiiLoops * n still marks where tenth n + 1 starts.
-                ' Removing at the same index hiiLoops times works because each removal shifts the
+                ' shifts an earlier one, so intTenth * n still marks where tenth n + 1 starts.
+                ' Removing at the same index intTenth times works because each removal shifts the
                 ' following rows down.
                 If bln9 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 8)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 8)
                     Next
                 End If
 
                 If bln8 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 7)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 7)
                     Next
                 End If
 
                 If bln7 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 6)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 6)
                     Next
                 End If
 
                 If bln6 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 5)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 5)
                     Next
                 End If
 
                 If bln5 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 4)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 4)
                     Next
                 End If
 
                 If bln4 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 3)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 3)
                     Next
                 End If
 
                 If bln3 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops * 2)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth * 2)
                     Next
                 End If
 
                 If bln2 = False Then
-                    For i = 0 To hiiLoops - 1
-                        dt.Rows.RemoveAt(hiiLoops)
+                    For i = 0 To intTenth - 1
+                        dt.Rows.RemoveAt(intTenth)
                     Next
                 End If
 
                 If bln1 = False Then
-                    For i = 0 To hiiLoops - 1
+                    For i = 0 To intTenth - 1
                         dt.Rows.RemoveAt(0)
                     Next
                 End If
@@ -303,14 +303,14 @@ Module modDB
 
                 ' Gives each row a distinct value from 0 to Count - 1, a random order of the rows.
                 ' Each value is placed on a random row still at -1, so later values need more
-                ' draws as fewer free rows remain. hiiLoops is reused here as a row index.
+                ' draws as fewer free rows remain. intTenth is reused here as a row index.
                 For intLoops = 0 To dt.Rows.Count - 1
                     blnCheck = False
                     Do
                         Randomize()
-                        hiiLoops = (dt.Rows.Count - 1) * Rnd()
-                        If dt.Rows(hiiLoops)("Random") = -1 Then
-                            dt.Rows(hiiLoops)("Random") = intLoops
+                        intTenth = (dt.Rows.Count - 1) * Rnd()
+                        If dt.Rows(intTenth)("Random") = -1 Then
+                            dt.Rows(intTenth)("Random") = intLoops
                             blnCheck = True
                         End If
                     Loop Until blnCheck = True

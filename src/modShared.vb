@@ -1,9 +1,5 @@
 Option Explicit On
 
-Imports System.Windows.Forms.Form
-Imports System.Windows.Forms.LinkLabel
-Imports System.Windows.Forms.LinkLabel.LinkLabelLinkClickedEventArgs
-
 Module modShared
     Public blnSaveState As Boolean
     Public blnHide As Boolean
@@ -159,7 +155,7 @@ Module modShared
     Public Function ShowTag(ByVal sender As Object, ByVal blnOn As Boolean) As String
         ' Handles both mouse over (blnOn True) and mouse out (False). The label's Text and Tag are
         ' swapped each time, so two calls restore the original text.
-        Dim lbl As New Label
+        Dim lbl As Label
         Dim strHolder As String
 
         Try
@@ -239,9 +235,7 @@ Module modShared
                 process.StartInfo.WindowStyle = ProcessWindowStyle.Normal
                 process.Start()
             Else
-                Dim strMessage As String
-                strMessage = "Unable to connect to " & strURL & "."
-                MsgBox(strMessage)
+                MsgBox("Unable to connect to " & strURL & ".")
             End If
         Catch ex As Exception
             ReportError("OpenLink", ex)
@@ -261,9 +255,7 @@ Module modShared
                 process.StartInfo.WindowStyle = ProcessWindowStyle.Normal
                 process.Start()
             Else
-                Dim strMessage As String
-                strMessage = "Request has failed."
-                MsgBox(strMessage)
+                MsgBox("Request has failed.")
             End If
         Catch ex As Exception
             ReportError("OpenLink", ex)
