@@ -45,7 +45,7 @@ Public Class frmKanaChoice
     Private bln9 As Boolean = True
     Private bln10 As Boolean = True
 
-    Private Sub frmKanaReverse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmKanaChoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             blnLoading = True
             hTable.Add(1, lblMeaning1)
@@ -105,7 +105,7 @@ Public Class frmKanaChoice
                 hTable(intLoop).Text = String.Empty
             Next
 
-            Dim drays As DataRow()
+            Dim dRows As DataRow()
 
             If blnRandom AndAlso blnRetry = False Then
                 ' The Random column is read as an index into dt.Rows, so it must hold a position
@@ -114,9 +114,9 @@ Public Class frmKanaChoice
             ElseIf blnRetry Then
                 ' In retry mode each answered row leaves this filter. A right first try clears
                 ' Include, and any miss sets Incorrect. RowID is used as a row index.
-                drays = dt.Select("Include = True And Incorrect = False")
-                intCurrent = CInt(drays(0)("RowID"))
-                drays = Nothing
+                dRows = dt.Select("Include = True And Incorrect = False")
+                intCurrent = CInt(dRows(0)("RowID"))
+                dRows = Nothing
             Else
                 intCurrent = intPlace
             End If
@@ -247,8 +247,8 @@ Public Class frmKanaChoice
                 lblCharacter.Font = fntRestart
                 lblCharacter.Text = "restart"
                 blnGuessing = True
-                Dim drays As DataRow() = dt.Select("Incorrect = True")
-                If drays.Length > 0 Then
+                Dim dRows As DataRow() = dt.Select("Incorrect = True")
+                If dRows.Length > 0 Then
                     lblRetry.BringToFront()
                     lblRetry.Visible = True
                     blnFinished = True
@@ -431,9 +431,9 @@ Public Class frmKanaChoice
             blnOptions = True
             ' blnOptions blocks repeat clicks until Timer2 clears it 350 ms later. Timer2 also
             ' undoes the one-pixel arrow shift.
-            blnShow = Not (blnShow = True)
+            blnShow = Not blnShow
 
-            picArrowDown.Visible = CBool(IIf(blnShow, False, True))
+            picArrowDown.Visible = Not blnShow
             picArrowUp.Visible = Not (picArrowDown.Visible)
             picArrowDown.Left += 1
             picArrowUp.Left += 1

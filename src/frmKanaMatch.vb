@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices.Marshal
-
 Public Class frmKanaMatch
 
     Public Sub New()
@@ -22,7 +20,7 @@ Public Class frmKanaMatch
     Private intCap As Integer = 10
     Private intInterval As Integer = 1000
     Private blnIncorrect, blnBonus As Boolean
-    Private blnPaused As Boolean
+    Private blnRunning As Boolean
     Private dt As DataTable
     Public blnHiragana, blnKatakana As Boolean
     Private blnGameOver, blnAdvanced As Boolean
@@ -104,7 +102,7 @@ Public Class frmKanaMatch
         LoadData()
         DisplayCharacters()
         ' Set after the board is filled, so Timer2 starts with the game running.
-        blnPaused = True
+        blnRunning = True
         lblPB.BackColor = Color.Silver
 
         Timer2.Interval = intInterval
@@ -534,9 +532,8 @@ Public Class frmKanaMatch
             Exit Sub
         End If
 
-        ' blnPaused True means the game is running: Timer3_Tick then starts Timer2 and shows the
-        ' pause button.
-        blnPaused = Not (blnPaused)
+        ' While blnRunning is True, Timer3_Tick starts Timer2 and shows the pause button.
+        blnRunning = Not (blnRunning)
 
         lblPause.BorderStyle = BorderStyle.Fixed3D
         lblResume.BorderStyle = BorderStyle.Fixed3D
@@ -561,7 +558,7 @@ Public Class frmKanaMatch
         ' Accepts: Nothing.
         ' 12/20/04.
 
-        If blnPaused = True Then
+        If blnRunning = True Then
             lblResume.Visible = False
             lblPause.Visible = True
             lblPaused.Visible = False

@@ -1,7 +1,5 @@
 Option Strict On
 
-Imports System.Drawing.Bitmap
-Imports System.Drawing.Image
 Imports System.Drawing.Printing
 Imports System.Drawing.Text
 Imports System.Drawing.Imaging
@@ -19,7 +17,6 @@ Public Class frmKanaPrint
     ''' Last row index to print, inclusive.
     ''' </summary>
     Dim intMax As Integer
-    Dim intStart As Integer
     Dim intPage As Integer
     ''' <summary>
     ''' Must be set before the form loads, because Load picks the hiragana or katakana query from
@@ -29,12 +26,11 @@ Public Class frmKanaPrint
 
     Private Sub PrintKanaWorkSheet(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim intX As Integer
-        Dim intY As Integer
-        Dim dblTop As Single
-        Dim intWidth As Integer
-        Dim intHeight As Integer
+        Dim sngAlpha As Single
+        Dim intCornerX As Integer
+        Dim intCornerY As Integer
         Dim bytKana As Byte()
-        Dim fntArial As New Font("Ms Gothic", 30, FontStyle.Regular, GraphicsUnit.Point, 0)
+        Dim fntKana As New Font("Ms Gothic", 30, FontStyle.Regular, GraphicsUnit.Point, 0)
         Dim bshBrush As New SolidBrush(Color.Black)
         Dim penGrey As New Pen(System.Drawing.Color.Gray, 1)
         Dim intMainBoxLength As Integer = 55
@@ -44,7 +40,7 @@ Public Class frmKanaPrint
         Dim imgAttributes As ImageAttributes  'used to render kana
         Dim blnNewPage As Boolean
         Dim intTextY As Integer
-        Dim bmpKana As System.IO.MemoryStream
+        Dim msKana As System.IO.MemoryStream
 
         ' Set up the ColorMatrix. 
         Dim colorMatrixElements As Single()() = _
@@ -56,7 +52,7 @@ Public Class frmKanaPrint
 
         cm = New ColorMatrix(colorMatrixElements)
         imgAttributes = New ImageAttributes()
-        bmpKana = New System.IO.MemoryStream
+        msKana = New System.IO.MemoryStream
 
         Try
             ' Set the color matrix attribute in the ImageAttributes object.  
@@ -78,11 +74,11 @@ Public Class frmKanaPrint
                 ' 60-unit band each.
                 intTextY += 60
                 ' With the left margin of 50 this lands at x=730, just right of the tenth box.
-                DrawPrintString(e.Graphics, CStr(dt.Rows(intPlace).Item("Kana")), fntArial, bshBrush, intX + 680, intTextY + 4)
+                DrawPrintString(e.Graphics, CStr(dt.Rows(intPlace).Item("Kana")), fntKana, bshBrush, intX + 680, intTextY + 4)
                 If Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then 'is there a picture?
                     bytKana = CType(dt.Rows(intPlace).Item("Picture"), Byte())
-                    bmpKana = New System.IO.MemoryStream(bytKana)
-                    Using imgKana As Image = System.Drawing.Bitmap.FromStream(bmpKana)
+                    msKana = New System.IO.MemoryStream(bytKana)
+                    Using imgKana As Image = System.Drawing.Bitmap.FromStream(msKana)
                         e.Graphics.DrawImage(imgKana, intX + 10, intTextY + 2, 45, 45)
                     End Using
                     bytKana = Nothing
@@ -91,40 +87,40 @@ Public Class frmKanaPrint
                 intX = intX + 80
                 ' The value is lowered before first use, so the guide alpha runs 0.35, 0.30 and so
                 ' on. Boxes where it reaches zero or below get only corner marks.
-                dblTop = 0.4F
+                sngAlpha = 0.4F
                 For intGapX As Integer = 0 To 540 Step 60
-                    intWidth = intX + intGapX
-                    intHeight = intTextY
-                    dblTop = CSng(dblTop - 0.05)
+                    intCornerX = intX + intGapX
+                    intCornerY = intTextY
+                    sngAlpha = CSng(sngAlpha - 0.05)
                     ' Element [3][3] scales the alpha channel; the setup matrix has it at 0. A row
                     ' with no picture gets no guide.
-                    colorMatrixElements(3)(3) = dblTop
-                    If dblTop > 0 AndAlso chkKana.Checked = True AndAlso Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then
+                    colorMatrixElements(3)(3) = sngAlpha
+                    If sngAlpha > 0 AndAlso chkKana.Checked = True AndAlso Not IsDBNull(dt.Rows(intPlace).Item("Picture")) Then
                         cm = New ColorMatrix(colorMatrixElements)
                         imgAttributes.SetColorMatrix(cm, ColorMatrixFlag.Default, ColorAdjustType.Bitmap)
                         imgAttributes.SetWrapMode(WrapMode.Clamp)
 
-                        bmp = New Bitmap(bmpKana)
-                        e.Graphics.DrawImage(bmp, New Rectangle(intWidth, intHeight, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, imgAttributes)
+                        bmp = New Bitmap(msKana)
+                        e.Graphics.DrawImage(bmp, New Rectangle(intCornerX, intCornerY, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, imgAttributes)
                         bmp.Dispose()
                     End If
 
                     ' Each 55-wide box is shown only by 8-long ticks at its four corners.
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth + intSmallBoxLength, intHeight)
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth, intHeight + intSmallBoxLength)
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX + intSmallBoxLength, intCornerY)
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX, intCornerY + intSmallBoxLength)
 
-                    intHeight = intTextY + intMainBoxLength
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth + intSmallBoxLength, intHeight)
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth, intHeight - intSmallBoxLength)
+                    intCornerY = intTextY + intMainBoxLength
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX + intSmallBoxLength, intCornerY)
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX, intCornerY - intSmallBoxLength)
 
-                    intWidth = intX + intGapX + intMainBoxLength
-                    intHeight = intTextY
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth - intSmallBoxLength, intHeight)
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth, intHeight + intSmallBoxLength)
+                    intCornerX = intX + intGapX + intMainBoxLength
+                    intCornerY = intTextY
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX - intSmallBoxLength, intCornerY)
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX, intCornerY + intSmallBoxLength)
 
-                    intHeight = intTextY + intMainBoxLength
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth - intSmallBoxLength, intHeight)
-                    e.Graphics.DrawLine(penGrey, intWidth, intHeight, intWidth, intHeight - intSmallBoxLength)
+                    intCornerY = intTextY + intMainBoxLength
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX - intSmallBoxLength, intCornerY)
+                    e.Graphics.DrawLine(penGrey, intCornerX, intCornerY, intCornerX, intCornerY - intSmallBoxLength)
                 Next
                 intPlace += 1
                 ' Stops at the table's end or at intMax, whichever comes first; clearing
@@ -138,10 +134,10 @@ Public Class frmKanaPrint
         Catch ex As Exception
             ReportError(Me.Name & ".PrintKanaSheet", ex)
         Finally
-            bmpKana = Nothing
+            msKana = Nothing
             penGrey.Dispose()
             bshBrush.Dispose()
-            fntArial.Dispose()
+            fntKana.Dispose()
             imgAttributes.Dispose()
         End Try
     End Sub

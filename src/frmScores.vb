@@ -28,46 +28,46 @@ Public Class frmScores
 #End Region
 
     Private Sub frmScores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim h As New Hashtable
-        Dim i As New Hashtable
-        Dim ii As New Hashtable
-        Dim dt As New DataTable
+        Dim htDate As New Hashtable
+        Dim htScore As New Hashtable
+        Dim htLevel As New Hashtable
+        Dim dt As DataTable
         Dim j As Integer
         Dim k As Integer
         Dim strSQL As String
 
-        h.Add(1, lblDate1)
-        h.Add(2, lblDate2)
-        h.Add(3, lblDate3)
-        h.Add(4, lblDate4)
-        h.Add(5, lblDate5)
-        h.Add(6, lblDate6)
-        h.Add(7, lblDate7)
-        h.Add(8, lblDate8)
-        h.Add(9, lblDate9)
-        h.Add(10, lblDate10)
+        htDate.Add(1, lblDate1)
+        htDate.Add(2, lblDate2)
+        htDate.Add(3, lblDate3)
+        htDate.Add(4, lblDate4)
+        htDate.Add(5, lblDate5)
+        htDate.Add(6, lblDate6)
+        htDate.Add(7, lblDate7)
+        htDate.Add(8, lblDate8)
+        htDate.Add(9, lblDate9)
+        htDate.Add(10, lblDate10)
 
-        i.Add(1, lblScore1)
-        i.Add(2, lblScore2)
-        i.Add(3, lblScore3)
-        i.Add(4, lblScore4)
-        i.Add(5, lblScore5)
-        i.Add(6, lblScore6)
-        i.Add(7, lblScore7)
-        i.Add(8, lblScore8)
-        i.Add(9, lblScore9)
-        i.Add(10, lblScore10)
+        htScore.Add(1, lblScore1)
+        htScore.Add(2, lblScore2)
+        htScore.Add(3, lblScore3)
+        htScore.Add(4, lblScore4)
+        htScore.Add(5, lblScore5)
+        htScore.Add(6, lblScore6)
+        htScore.Add(7, lblScore7)
+        htScore.Add(8, lblScore8)
+        htScore.Add(9, lblScore9)
+        htScore.Add(10, lblScore10)
 
-        ii.Add(1, lblLevel1)
-        ii.Add(2, lblLevel2)
-        ii.Add(3, lblLevel3)
-        ii.Add(4, lblLevel4)
-        ii.Add(5, lblLevel5)
-        ii.Add(6, lblLevel6)
-        ii.Add(7, lblLevel7)
-        ii.Add(8, lblLevel8)
-        ii.Add(9, lblLevel9)
-        ii.Add(10, lblLevel10)
+        htLevel.Add(1, lblLevel1)
+        htLevel.Add(2, lblLevel2)
+        htLevel.Add(3, lblLevel3)
+        htLevel.Add(4, lblLevel4)
+        htLevel.Add(5, lblLevel5)
+        htLevel.Add(6, lblLevel6)
+        htLevel.Add(7, lblLevel7)
+        htLevel.Add(8, lblLevel8)
+        htLevel.Add(9, lblLevel9)
+        htLevel.Add(10, lblLevel10)
 
         strSQL = "Select Top 10 [Date], [Level], Score " & _
                 "From Scores " & _
@@ -78,9 +78,9 @@ Public Class frmScores
         j = CInt(IIf(dt.Rows.Count - 1 > 9, 9, dt.Rows.Count - 1))
         For k = 0 To j
             ' Label tables are keyed 1 to 10 while rows start at 0.
-            h(k + 1).Text = dt.Rows(k).Item("Date")
-            ii(k + 1).Text = dt.Rows(k).Item("Level")
-            i(k + 1).Text = dt.Rows(k).Item("Score")
+            htDate(k + 1).Text = dt.Rows(k).Item("Date")
+            htLevel(k + 1).Text = dt.Rows(k).Item("Level")
+            htScore(k + 1).Text = dt.Rows(k).Item("Score")
         Next
 
         dt.Dispose()
