@@ -201,12 +201,12 @@ Public Class frmKanjiRead
         DisplayEntry()
     End Sub
 
-    Private Sub frmKanaRead_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmKanjiRead_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'Save window position
         SavePosition(Me.Text, Me.Left, Me.Top)
     End Sub
 
-    Private Sub frmKanaRead_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub frmKanjiRead_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         SaveOpenState(Me.Text)
     End Sub
 

@@ -207,32 +207,32 @@ Public Class frmKanjiReverse
             strNext(0) = dt.Rows(intFirst).Item(strField)
             strNext(1) = dt.Rows(intFirst).Item("ID")
 
-            Dim sql() As String
+            Dim strSQL As String
             Dim intStrokes As Integer
-            Dim leftStrokes As Integer
-            Dim rightStrokes As Integer
+            Dim intMinStrokes As Integer
+            Dim intMaxStrokes As Integer
 
             Dim dtIDs As DataTable
             Dim newKanji As DataRow
-            Dim intnewKanji As Integer
+            Dim intNewKanji As Integer
             Dim replacementFound() As DataRow
 
             If cboDifficulty.SelectedIndex = 1 Then 'challenging
 
                 intStrokes = CInt(dt.Rows(intFirst).Item("Strokes"))
-                leftStrokes = intStrokes - 2
-                rightStrokes = intStrokes + 6
+                intMinStrokes = intStrokes - 2
+                intMaxStrokes = intStrokes + 6
 
                 ' Candidates share a group with the answer and have from 2 fewer to 6 more
                 ' strokes. For example, 10 strokes gives 8 to 16.
                 ' A kanji that shares several groups with the answer is listed once.
-                sql = {"SELECT Distinct Top 30 KanjiGroups.Kanji as ID, StrokeCount FROM KanjiGroups " &
+                strSQL = "SELECT Distinct Top 30 KanjiGroups.Kanji as ID, StrokeCount FROM KanjiGroups " &
                 "WHERE KanjiGroups.GroupID In (" & _
                 "SELECT Distinct KanjiGroups.GroupID FROM KanjiGroups " & _
-                "WHERE KanjiGroups.Kanji = '" & Replace(strNext(1), "'", "''") & "') And StrokeCount >= " & leftStrokes & _
-                " And StrokeCount <= " & rightStrokes & " Order By StrokeCount"}
+                "WHERE KanjiGroups.Kanji = '" & Replace(strNext(1), "'", "''") & "') And StrokeCount >= " & intMinStrokes & _
+                " And StrokeCount <= " & intMaxStrokes & " Order By StrokeCount"
 
-                dtIDs = modDB.GetDataTable(String.Concat(sql), False, True, True, True, True, True, True, True, True, True, True)
+                dtIDs = modDB.GetDataTable(strSQL, False, True, True, True, True, True, True, True, True, True, True)
 
                 ' Fewer than 13 related candidates are topped up with random rows from the current
                 ' set, as far as it has IDs that are not listed yet.
@@ -245,14 +245,14 @@ Public Class frmKanjiReverse
                     ' repeated until a new ID is added.
                     For i As Integer = Math.Min(13 - dtIDs.Rows.Count, intFree - 1) To 0 Step -1
 
-                        intnewKanji = CInt(Rnd() * (DR.Length - 1))
-                        replacementFound = dtIDs.Select("ID = '" & DR(intnewKanji).Item("ID") & "'")
+                        intNewKanji = CInt(Rnd() * (DR.Length - 1))
+                        replacementFound = dtIDs.Select("ID = '" & DR(intNewKanji).Item("ID") & "'")
 
                         If replacementFound.Length > 0 Then
                             i += 1
                         Else
                             newKanji = dtIDs.NewRow
-                            newKanji("ID") = DR(intnewKanji).Item("ID")
+                            newKanji("ID") = DR(intNewKanji).Item("ID")
                             dtIDs.Rows.Add(newKanji)
                         End If
 
@@ -262,7 +262,7 @@ Public Class frmKanjiReverse
 
             End If
 
-            Dim intMaX As Integer
+            Dim intMax As Integer
 
             ' The array is cleared first so the duplicate check only sees the picks made in this
             ' pass.
@@ -270,39 +270,39 @@ Public Class frmKanjiReverse
                 preFetch(i) = String.Empty
             Next
 
-            'set intMaX
+            'set intMax
             If dt.Rows.Count < 12 Then
-                intMaX = dt.Rows.Count
+                intMax = dt.Rows.Count
                 ' In Challenging mode the padded candidate list can bring the choice count back up
                 ' to 12 even when the set is small.
-                If cboDifficulty.SelectedIndex = 1 AndAlso dtIDs.Rows.Count > intMaX Then
+                If cboDifficulty.SelectedIndex = 1 AndAlso dtIDs.Rows.Count > intMax Then
 
-                    intMaX = IIf(dtIDs.Rows.Count >= 12, 12, dtIDs.Rows.Count)
+                    intMax = IIf(dtIDs.Rows.Count >= 12, 12, dtIDs.Rows.Count)
                 End If
             Else
-                intMaX = 12
+                intMax = 12
             End If
 
-            strNext(3) = intMaX
+            strNext(3) = intMax
 
-            ' CInt rounds, so intMaX 12 gives Rnd() * 11 rounded to 0..11, plus 1, which is slot 1
+            ' CInt rounds, so intMax 12 gives Rnd() * 11 rounded to 0..11, plus 1, which is slot 1
             ' to 12. Slots 1 and 12 come up about half as often as the middle slots.
-            Dim intSelect As Integer = CInt(Rnd() * (intMaX - 1)) + 1
+            Dim intSelect As Integer = CInt(Rnd() * (intMax - 1)) + 1
 
-            System.Diagnostics.Debug.WriteLine("Max: " & intMaX & " Chosen: " & intSelect)
+            System.Diagnostics.Debug.WriteLine("Max: " & intMax & " Chosen: " & intSelect)
 
             strNext(2) = intSelect  'return this value
             ' The answer is placed first so no distractor can repeat it.
             preFetch(intSelect) = strNext(1)  'display this character
 
-            For i As Integer = 1 To intMaX
+            For i As Integer = 1 To intMax
                 If i <> intSelect Then
                     Randomize()
                     Dim blnContinue As Boolean = False
                     Dim intKanjiIndex As Integer
                     Dim strKanjiID As String
                     ' This loop ends only when it draws an ID not already in preFetch, so the pool
-                    ' it draws from must hold at least intMaX distinct IDs.
+                    ' it draws from must hold at least intMax distinct IDs.
                     Do
                         Randomize()
                         If cboDifficulty.SelectedIndex = 1 Then
@@ -705,7 +705,7 @@ Public Class frmKanjiReverse
         If blnOptions = True Then Exit Sub
         blnOptions = True
         blnShow = Not blnShow
-        picArrowDown.Visible = IIf(blnShow = True, False, True)
+        picArrowDown.Visible = Not blnShow
         picArrowUp.Visible = Not picArrowDown.Visible
         picArrowDown.Left += 1
         picArrowUp.Left += 1

@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.ComponentModel
 Partial Public Class frmKanjiStrokeOrder
     Inherits System.Windows.Forms.Form
-    Private intMost As Integer
     Private dt As DataTable
     Private intPlace As Integer
     ''' <summary>
@@ -169,7 +168,7 @@ Partial Public Class frmKanjiStrokeOrder
         Dim intRow As Integer
         Dim ms As MemoryStream
         Dim strField As String
-        Dim Font As Font = New Font("Ms Gothic", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
+        Dim fntBrief As Font = New Font("Ms Gothic", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
         Dim brush As Brush = New SolidBrush(Color.Black)
         Try
             dtBrief = GetDataTable("Select Meaning, [On], Kun, Nanori From Kanji Where ID = '" & Replace(Me.strID, "'", "''") & "'", False, True, True, True, True, True, True, True, True, True, True)
@@ -188,13 +187,13 @@ Partial Public Class frmKanjiStrokeOrder
                     strField = IIf(IsDBNull(dtBrief.Rows(0)("Meaning")), String.Empty, dtBrief.Rows(0)("Meaning"))
                     ' These lines start at 863 and step 13, which places them below the bottom of the
                     ' grid at 765.
-                    DrawPrintString(e.Graphics, "Meaning: " & strField, Font, brush, 0, 863)
+                    DrawPrintString(e.Graphics, "Meaning: " & strField, fntBrief, brush, 0, 863)
                     strField = IIf(IsDBNull(dtBrief.Rows(0)("On")), String.Empty, dtBrief.Rows(0)("On"))
-                    DrawPrintString(e.Graphics, "On: " & strField, Font, brush, 0, 876)
+                    DrawPrintString(e.Graphics, "On: " & strField, fntBrief, brush, 0, 876)
                     strField = IIf(IsDBNull(dtBrief.Rows(0)("Kun")), String.Empty, dtBrief.Rows(0)("Kun"))
-                    DrawPrintString(e.Graphics, "Kun: " & strField, Font, brush, 0, 889)
+                    DrawPrintString(e.Graphics, "Kun: " & strField, fntBrief, brush, 0, 889)
                     strField = IIf(IsDBNull(dtBrief.Rows(0)("Nanori")), String.Empty, dtBrief.Rows(0)("Nanori"))
-                    DrawPrintString(e.Graphics, "Nanori: " & strField, Font, brush, 0, 902)
+                    DrawPrintString(e.Graphics, "Nanori: " & strField, fntBrief, brush, 0, 902)
                 End If
 
                 Dim intWSpace As Integer = 160
@@ -269,7 +268,7 @@ Partial Public Class frmKanjiStrokeOrder
             If Not dtBrief Is Nothing Then dtBrief.Dispose()
             penCross.Dispose()
             brush.Dispose()
-            Font.Dispose()
+            fntBrief.Dispose()
             ms = Nothing
             ' The sheet is always a single page.
             e.HasMorePages = False

@@ -109,9 +109,9 @@ Public Class frmSentences
         lblSentence.Text = dt.Rows(intPosition).Item("Japanese")
         For intChar As Int32 = 1 To Len(lblSentence.Text)
             Dim strChar As String = Mid(lblSentence.Text, intChar, 1)
-            Dim intChar2 As Int32 = AscW(strChar)
+            Dim intCode As Int32 = AscW(strChar)
             ' Both bounds are exclusive: only code points 12540 through 65280 get a label.
-            If intChar2 > 12539 And intChar2 < 65281 Then 'Not a kana or punctuation
+            If intCode > 12539 And intCode < 65281 Then 'Not a kana or punctuation
                 Dim blnFound As Boolean = False
                 Dim intTotal As Int32
                 ' This stops at the first free slot or at a slot already holding this character,
@@ -175,9 +175,9 @@ Public Class frmSentences
 
     Private Sub mnuItemsCompounds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuItemsCompounds.Click
         Dim fChild As New frmKanjiCompounds
-        Dim strSentence As String = "SELECT Compounds.Kanji, Compounds.Hiragana As Kana, Compounds.Meaning " & _
+        Dim strSQL As String = "SELECT Compounds.Kanji, Compounds.Hiragana As Kana, Compounds.Meaning " & _
         "FROM Compounds WHERE Instr(1, [Kanji], '" & Me.strChar & "') > 0;"
-        fChild.strSQL = strSentence
+        fChild.strSQL = strSQL
         fChild.Text = "Kanji Compounds"
         fChild.MdiParent = Me.ParentForm
         fChild.Show()
@@ -185,11 +185,11 @@ Public Class frmSentences
 
     Private Sub mnuItemsEntries_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuItemsEntries.Click
         Dim fChild As New frmKanjiCompounds
-        Dim strSentence As String = "SELECT Entries.Kanji, Entries.Kana, Meanings.Meaning " & _
+        Dim strSQL As String = "SELECT Entries.Kanji, Entries.Kana, Meanings.Meaning " & _
         "FROM (Entries INNER JOIN EntriesMeanings ON Entries.EntryID = EntriesMeanings.EntryID) " & _
         "INNER JOIN Meanings ON EntriesMeanings.MeaningID = Meanings.MeaningID " & _
         "WHERE Instr(1, [Kanji], '" & Me.strChar & "') > 0;"
-        fChild.strSQL = strSentence
+        fChild.strSQL = strSQL
         fChild.Text = "Kanji Entries"
         fChild.MdiParent = Me.ParentForm
         fChild.Show()
@@ -199,10 +199,10 @@ Public Class frmSentences
         Dim fChild As New frmKanjiCompounds
         ' The four idiom columns are joined into one Kanji column, and a row matches when the
         ' kanji is in any of the four positions.
-        Dim strSentence As String = "SELECT [1st] & [2nd] & [3rd] & [4th] AS Kanji, Idioms.Kana, Idioms.Meaning " & _
+        Dim strSQL As String = "SELECT [1st] & [2nd] & [3rd] & [4th] AS Kanji, Idioms.Kana, Idioms.Meaning " & _
               "FROM(Idioms) WHERE (([1st]='" & Me.strChar & "' Or [2nd]='" & Me.strChar & "' " & _
             "Or [3rd]='" & Me.strChar & "' Or [4th]='" & Me.strChar & "'));"
-        fChild.strSQL = strSentence
+        fChild.strSQL = strSQL
         fChild.Text = "Kanji Idioms"
         fChild.blnIdioms = True
         fChild.MdiParent = Me.ParentForm
