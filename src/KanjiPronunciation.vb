@@ -110,9 +110,8 @@ Public Class KanjiPronunciation
             For intCounter As Integer = 1 To strKanji.Length
                 Dim strKanjiCharacter As String = Mid(strKanji, intCounter, 1)
                 Dim drows As DataRow() = dtKanji.Select("ID = '" & strKanjiCharacter & "'")
-                Dim intRows As Integer = drows.Length
 
-                If intRows > 0 Then
+                If drows.Length > 0 Then
                     Return True
                 End If
             Next
@@ -135,9 +134,8 @@ Public Class KanjiPronunciation
             For intCounter As Integer = 1 To strKanji.Length
                 Dim strKanjiCharacter As String = Mid(strKanji, intCounter, 1)
                 Dim drows As DataRow() = dtKana.Select("Hiragana = '" & strKanjiCharacter & "' Or Katakana = '" & strKanjiCharacter & "'")
-                Dim intRows As Integer = drows.Length
 
-                If intRows > 0 Then
+                If drows.Length > 0 Then
                     bolFirst = True
                 Else
                     If bolFirst = False Then
@@ -199,7 +197,6 @@ Public Class KanjiPronunciation
         ' The upper bound is the string length, so slots 1 to Length line up with Mid positions.
         ' Slot 0 is spare so the backward Taken loops that run down to 0 stay in range.
         Dim udtKanaSection(strKana.Length) As Section
-        Dim udtKanjiSection(strKana.Length) As Section
         Dim udtKanjiSection2(strKanji.Length) As Section
 
         Dim strKanjiCharacter As String
@@ -274,7 +271,7 @@ Public Class KanjiPronunciation
                 ' The scan starts at the written character's own position because each earlier
                 ' character has used at least one kana. For 食べる and たべる, 食 claims た at 1, and べ
                 ' and る match positions 2 and 3.
-                For intCounterKana As Integer = 0 + intCounterKanji To strKana.Length Step 1
+                For intCounterKana As Integer = intCounterKanji To strKana.Length Step 1
                     If udtKanaSection(intCounterKana).Taken = False Then
                         Debug.WriteLine(String.Empty)
                         Debug.WriteLine("Kanji character: " & strKanjiCharacter & " kana character: " & udtKanaSection(intCounterKana).Hiragana)

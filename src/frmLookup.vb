@@ -31,8 +31,6 @@ Public Class frmLookup
         'Set table styles
         tableStyle.RowHeadersVisible = False
         tableStyle.ReadOnly = True
-        txtRomajiColumnStyle = New DataGridTextBoxColumn()
-        txtKanjiColumnStyle = New DataGridTextBoxColumn()
 
         'Romaji
         txtRomajiColumnStyle.MappingName = "Romaji"
@@ -64,7 +62,7 @@ Public Class frmLookup
     ''' <summary>
     ''' Clears all input to defaults
     ''' </summary>
-    Private Sub cmdlear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
+    Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
         'Clear input
         txtRomaji.Clear()
         txtKana.Clear()
@@ -99,7 +97,6 @@ Public Class frmLookup
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         Dim where As Boolean
         Dim meaning As Boolean
-        Dim kanji As Boolean
         Dim start As Boolean
         Dim addWhere As Boolean
         Dim sFilter As String
@@ -239,7 +236,7 @@ Public Class frmLookup
             dtbEntries.TableName = "Entries"
             ' The grid applies the column styles only while their MappingName equals the bound
             ' table's name, "Entries".
-            tableStyle.MappingName = dtbEntries.TableName.ToString
+            tableStyle.MappingName = dtbEntries.TableName
             grdEntries.DataSource = dtbEntries
         End If
         Cursor = Cursors.Default

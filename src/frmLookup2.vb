@@ -95,21 +95,21 @@ Public Class frmLookup2
 
         Debug.WriteLine(sSQL)
 
-        Dim dvResults As DataTable = GetDataTable(sSQL, False, True, True, True, True, True, True, True, True, True, True)
+        Dim dtResults As DataTable = GetDataTable(sSQL, False, True, True, True, True, True, True, True, True, True, True)
 
         ' cmdAdd later reads the Include and EntryID columns from this bound table.
-        dvResults.TableName = "Entries"
-        dgvEntries.DataSource = dvResults
+        dtResults.TableName = "Entries"
+        dgvEntries.DataSource = dtResults
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub frmLookup_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub frmLookup2_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         dgvEntries.Height = Me.Height - 115
         dgvEntries.Width = Me.Width - 25
         pnlLists.Top = dgvEntries.Top + dgvEntries.Height + 8
     End Sub
 
-    Private Sub frmLookup_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmLookup2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter (13) runs the search. KeyPreview lets the form see the key before the focused
         ' control does.
         If Asc(e.KeyChar) = 13 Then
@@ -118,11 +118,11 @@ Public Class frmLookup2
         End If
     End Sub
 
-    Private Sub frmLookup_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmLookup2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Call SavePosition(Me.Text, CStr(Me.Left), CStr(Me.Top))
     End Sub
 
-    Private Sub frmLookup_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub frmLookup2_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         Call SaveOpenState(Me.Text)
     End Sub
 
@@ -133,9 +133,9 @@ Public Class frmLookup2
                 ' An existing list is never overwritten. The new list starts as an empty file
                 ' named exactly as typed.
                 If Not File.Exists(Application.StartupPath & "\Lists\" & sFile) Then
-                    Dim re As New StreamWriter(Application.StartupPath & "\Lists\" & sFile)
-                    re.Close()
-                    re.Dispose()
+                    Dim sw As New StreamWriter(Application.StartupPath & "\Lists\" & sFile)
+                    sw.Close()
+                    sw.Dispose()
                     cboLists.Items.Add(sFile)
                     cboLists.Text = sFile
                 Else
@@ -151,11 +151,11 @@ Public Class frmLookup2
         ' This runs once at load. Lists made later are added to the combo by cmdNewList.
         Dim di As New DirectoryInfo(Application.StartupPath & "\Lists\")
         Dim fiArr As FileInfo() = di.GetFiles()
-        Dim fri As FileInfo
+        Dim fi As FileInfo
 
-        For Each fri In fiArr
-            cboLists.Items.Add(fri.Name)
-        Next fri
+        For Each fi In fiArr
+            cboLists.Items.Add(fi.Name)
+        Next fi
 
     End Sub
 
@@ -199,12 +199,12 @@ Public Class frmLookup2
                 ' 990 existing plus 15 selected writes nothing, and the message says 10 more are
                 ' allowed.
                 If i + lCount <= 1000 Then
-                    Dim re As New StreamWriter(Application.StartupPath & "\Lists\" & cboLists.Text, True)
+                    Dim sw As New StreamWriter(Application.StartupPath & "\Lists\" & cboLists.Text, True)
                     For i = 0 To sIDs.Length - 1
-                        re.WriteLine(sIDs(i))
+                        sw.WriteLine(sIDs(i))
                     Next
-                    re.Close()
-                    re.Dispose()
+                    sw.Close()
+                    sw.Dispose()
 
                     ' The checks are cleared only after a successful write, so pressing Add again
                     ' does not append the same IDs twice.
@@ -231,7 +231,7 @@ Public Class frmLookup2
     ''' switches to romaji. Uppercase letters are not in the list, so they do not count.
     ''' </summary>
     Private Sub CheckFieldType()
-        Dim bNum As Boolean
+        Dim bRomaji As Boolean
 
         Dim sCharacters As String = "abcdefghijklmnopqrstuvwxyz"
         If txtLookFor.Text.Length > 0 AndAlso (cboField.SelectedIndex = 1 OrElse cboField.SelectedIndex = 2) Then
@@ -239,13 +239,13 @@ Public Class frmLookup2
             For i As Integer = 0 To txtLookFor.Text.Length - 1
                 s = txtLookFor.Text.Substring(i, 1)
                 If sCharacters.Contains(s) = True Then
-                    bNum = True
+                    bRomaji = True
                     Exit For
                 End If
             Next
-            If cboField.SelectedIndex = 1 AndAlso bNum = False Then
+            If cboField.SelectedIndex = 1 AndAlso bRomaji = False Then
                 cboField.SelectedIndex = 2
-            ElseIf cboField.SelectedIndex = 2 AndAlso bNum = True Then
+            ElseIf cboField.SelectedIndex = 2 AndAlso bRomaji = True Then
                 cboField.SelectedIndex = 1
             End If
 

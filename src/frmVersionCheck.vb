@@ -1,7 +1,7 @@
 Imports System.Threading
 Public Class frmVersionCheck
     Private job As New Thread(AddressOf getPage)
-    Private str As String
+    Private strLatest As String
 
     Private Sub frmVersionCheck_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Show and pump messages first so the window paints before the network call begins.
@@ -28,12 +28,12 @@ Public Class frmVersionCheck
             Debug.WriteLine("Response stream received")
             read = New Char(10) {}
             ' One Read call returns at most 10 characters, possibly fewer; only the first count of
-            ' them go into str.
+            ' them go into strLatest.
             count = readStream.Read(read, 0, 10)
-            str = New String(read, 0, count)
+            strLatest = New String(read, 0, count)
             response.Close()
         Catch ex As Exception
-            ' str stays Nothing, which Timer1_Tick reports on the form's own thread.
+            ' strLatest stays Nothing, which Timer1_Tick reports on the form's own thread.
         End Try
     End Sub
 
@@ -54,16 +54,16 @@ Public Class frmVersionCheck
             pbDL.Refresh()
             lblStatus.Text = "Done."
             Application.DoEvents()
-            ' str stays Nothing when any step before its assignment threw.
-            If str Is Nothing Then
+            ' strLatest stays Nothing when any step before its assignment threw.
+            If strLatest Is Nothing Then
                 lblResult.Text = "Error connecting to server."
                 MsgBox("Error connecting to server.  Please try again later.")
                 Exit Sub
             End If
             ' TrimEnd drops a trailing newline or spaces from the file; any other difference,
             ' including an older published number, counts as an update.
-            If str.TrimEnd <> strVersion Then
-                lblResult.Text = "Version " & str & " is available for download."
+            If strLatest.TrimEnd <> strVersion Then
+                lblResult.Text = "Version " & strLatest & " is available for download."
                 lblResult.Visible = True
                 lnkDownload.Visible = True
                 lnkLog.Visible = True

@@ -77,17 +77,17 @@ Public Class frmVocabularyListsEdit
         'Show the available lists
 
         Dim di As New IO.DirectoryInfo(Application.StartupPath & "\Lists\")
-        Dim diar As IO.FileInfo() = di.GetFiles()
-        Dim dra As IO.FileInfo
+        Dim fiArr As IO.FileInfo() = di.GetFiles()
+        Dim fi As IO.FileInfo
 
         'List the names of all files in the specified directory:
-        For Each dra In diar
-            cboLists.Items.Add(dra.Name)
+        For Each fi In fiArr
+            cboLists.Items.Add(fi.Name)
         Next
 
     End Sub
 
-    Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
+    Private Sub cmdRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
 
         Dim SelectedEntryIDs() As String = Nothing
         Dim Selection As Boolean
